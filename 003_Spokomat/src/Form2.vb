@@ -1,0 +1,19 @@
+Public Class Form2
+    Dim c1 As Double
+
+    Private Sub form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub cmdcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcalc.Click
+        If txtlace.Text > "0" And txtspokecount.Text > "0" And txterd.Text > "0" And txttk.Text > "0" And txtwlwr.Text > "0" And txthubhole.Text > "0" Then
+
+            ' With the defaults the angle is 2π·3/16 (67.5°), giving about 263.5 minus half the
+            ' 2,5 hole, so 262.3 mm.
+            c1 = Math.Sqrt((CDbl(txttk.Text) / 2 * Math.Sin(6.283185307179586 * CDbl(txtlace.Text) / CDbl(txtspokecount.Text))) ^ 2 + (CDbl(txterd.Text) / 2 - CDbl(txttk.Text) / 2 * Math.Cos(6.283185307179586 * CDbl(txtlace.Text) / CDbl(txtspokecount.Text))) ^ 2 + ((CDbl(txtwlwr.Text)) ^ 2)) - (CDbl(txthubhole.Text)) / 2
+
+            txtresspokelength.Text = c1
+        End If
+    End Sub
+
+End Class
