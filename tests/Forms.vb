@@ -1,0 +1,48 @@
+Imports System.Globalization
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' 001 and 002 are both assemblies named WindowsApplication1 with a Form1 in the same namespace, so
+''' each is loaded from its own build output and driven through its controls by name.
+''' </summary>
+Module Forms
+    Private ReadOnly loaded As New Dictionary(Of String, Assembly)
+
+    Function Open(ByVal folder As String) As Form
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        If Not loaded.ContainsKey(folder) Then
+            Dim root = AppDomain.CurrentDomain.BaseDirectory
+            loaded(folder) = Assembly.LoadFile(Path.GetFullPath(Path.Combine(root, "..", "..", "..", "..", folder, "src", "bin", "Debug", "net48", "WindowsApplication1.exe")))
+        End If
+        Dim f = CType(Activator.CreateInstance(loaded(folder).GetType("WindowsApplication1.Form1")), Form)
+        f.Show()
+        Return f
+    End Function
+
+    Function Find(ByVal f As Form, ByVal name As String) As Object
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>Clicks a button and returns the text of the message box it opens, or Nothing.</summary>
+    Function ClickForMessage(ByVal button As Button) As String
+        Dim shown As String = Nothing
+        Dim owner = button.FindForm()
+        Dim t As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               For Each o As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If o IsNot owner Then
+                                       ' Mono draws the message box text itself, so it is read from the box's own fields.
+                                       shown = String.Join(" ", o.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(o)))
+                                       o.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        button.PerformClick()
+        t.Stop()
+        Return shown
+    End Function
+End Module
