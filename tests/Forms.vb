@@ -3,6 +3,9 @@ Imports System.IO
 Imports System.Reflection
 Imports System.Threading
 
+' The forms share one Windows Forms message loop, so the tests run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' 001 and 002 are both assemblies named WindowsApplication1 with a Form1 in the same namespace, so
 ''' each is loaded from its own build output and driven through its controls by name.
