@@ -49,3 +49,17 @@ Module Forms
         Return shown
     End Function
 End Module
+
+''' <summary>003: its Form1 as the program starts it, under de-DE, and a way to pick list items.</summary>
+Module Spokomat3
+    Function Start() As Spokomat.Form1
+        Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        Dim f As New Spokomat.Form1
+        f.Show()
+        Return f
+    End Function
+
+    Sub Pick(ByVal box As ComboBox, ByVal item As String)
+        box.SelectedIndex = box.Items.IndexOf(item)
+    End Sub
+End Module

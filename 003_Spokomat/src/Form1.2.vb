@@ -324,4 +324,254 @@ Partial Public Class Form1
     End Sub
 
 
+    ''' <summary>
+    ''' The English counterpart of Langde: the same members in the same order.
+    ''' </summary>
+    Private Sub Langen()
+        DeutschToolStripMenuItem.Checked = False
+        EnglishToolStripMenuItem.Checked = True
+        TestToolStripMenuItem2.Text = "Help"
+        LanguageToolStripMenuItem.Text = "Language"
+        DeutschToolStripMenuItem.Text = "German"
+        EnglishToolStripMenuItem.Text = "English"
+        OldHubFormatToolStripMenuItem.Text = "Old spokomat.ini (hub A/B)"
+        TabControl1.TabPages(0).Text = "Rim"
+        TabControl1.TabPages(1).Text = "Hub"
+        TabControl1.TabPages(2).Text = "Spokes"
+        TabControl1.TabPages(3).Text = "Nipples"
+        TabControl1.TabPages(4).Text = "Elongation"
+        TabControl1.TabPages(5).Text = "Calculation"
+        AutomatischeUpdatesToolStripMenuItem.Text = "Check for updates automatically"
+        UpdateToolStripMenuItem.Text = "Check whether a new version is available"
+        PopupInstallerToolStripMenuItem.Text = "Show updater when a new version is available"
+        OpenDataFolderToolStripMenuItem.Text = "Open data folder"
+        AboutToolStripMenuItem.Text = "About Spokomat"
+        SpendenToolStripMenuItem.Text = "Donate"
+        NabeOffsetConvertToolStripMenuItem.Text = "Hub Offset Convert"
+
+        cmbrimmodel.Text = "<- Choose size first"
+        GroupBox3.Text = "Rim"
+        chk3mmerd.Text = "+3mm add? (SSD/++)"
+        lbloffset.Text = "Total offset from asym. rim holes or off-centre dishing (L/R)"
+        lblrimweight.Text = "Weight"
+        lblpairedrim.Text = "Paired spoking (rim only)"
+        chkpairedrim.Text = "yes/no"
+        lblpairedrimdistance.Text = "Hole distance"
+        lblrimcompression.Text = "Load from spoke tension + tyre pressure"
+        lblrimcomment.Text = "ERD is not always 100% exact, it refers to standard nipples!"
+        lblrimcomment2.Text = "Makers such as Alex, Mavic, Newmen, NoTubes, Remerx, Spank, WTB need" + Environment.NewLine + "+2-3mm, because the seat on the rim is measured (spoke support diameter, ++)." + Environment.NewLine + "Typically +1,5mm per nipple result if the thread is not fully used." + Environment.NewLine + "With DT, FRM, Pacenti, Velocity no addition is needed. It is best" + Environment.NewLine + "to measure the ERD yourself beforehand and compare it with rims of similar" + Environment.NewLine + "height and the same size. The slot in a 12mm nipple is usually" + Environment.NewLine + "empty to half full when measuring; in the first case the spoke lengths" + Environment.NewLine + "should not be rounded down. It is *not* recommended to measure the ERD to" + Environment.NewLine + "the top edge of the nipple, as there is then sometimes too little reserve."
+        ToolTip1.AutoPopDelay = 30000
+        ToolTip1.SetToolTip(lblerd, "This is the value used for the calculation, taking into account any correction factors below.")
+        ToolTip1.SetToolTip(lbloffset, "How far are the spoke holes in the rim offset sideways?")
+        ToolTip1.SetToolTip(numleftoffset, "How far are the spoke holes in the rim offset sideways for the left spokes?" + Environment.NewLine + "Positive value if the hole moves closer to the flange, the spoke gets shorter and the lateral angle smaller." + Environment.NewLine + "Negative value for longer spokes, the angle gets higher." + Environment.NewLine + "Example Ryde Trace (asym. drilling) front wheel: L -3, R +3 - rear wheel: L +3, R -3" + Environment.NewLine + "or e.g. generally symmetrically offset holes: +2" + Environment.NewLine + "For EVO6 a value of L +3, R -3 is given (without rim offset)")
+        ToolTip1.SetToolTip(numrightoffset, "How far are the spoke holes in the rim offset sideways for the right spokes?" + Environment.NewLine + "Positive value if the hole moves closer to the flange, the spoke gets shorter and the lateral angle smaller." + Environment.NewLine + "Negative value for longer spokes, the angle gets higher." + Environment.NewLine + "Example Ryde Trace (asym. drilling) front wheel: L -3, R +3 - rear wheel: L +3, R -3" + Environment.NewLine + "or e.g. generally symmetrically offset holes: +2" + Environment.NewLine + "For EVO6 a value of L +3, R -3 is given (without rim offset)")
+        ToolTip1.SetToolTip(cmbrimmodel, "All ERD values are makers' figures unless stated otherwise!")
+        ToolTip1.SetToolTip(lblrimhole, "The chosen value is entered automatically in the Spokes tab.")
+        ToolTip1.SetToolTip(chk3mmerd, "This checkbox adds 3mm to the maker's value, because of" + Environment.NewLine + "different measuring methods (ERD vs. spoke support diameter)." + Environment.NewLine + "Caution: With e.g. DT and Velocity no 3mm addition is needed." + Environment.NewLine + "With the spoke support diameter, also called ++, the" + Environment.NewLine + "maker measures only to the rim bed." + Environment.NewLine + "The ERD, however, goes at least to the nipple slot." + Environment.NewLine + "Mavic was the first maker to state the rim bed." + Environment.NewLine + "Mavic Support Spoke Diameter + 2x1.5mm nipple = ERD.")
+        ToolTip1.SetToolTip(chkerdaddcustom, "This checkbox adds a user-defined value to the maker's value." + Environment.NewLine + "Ryde rims in particular often have far too low an ERD.")
+        ToolTip1.SetToolTip(lblpairedrim, "Rims on which 2 rim holes are moved closer together.")
+        ToolTip1.SetToolTip(lblpairedrimdistance, "The hole distance between the holes lying close together.")
+        ToolTip1.SetToolTip(lblrimthick, "The wall thickness of the rim is usually 2-3mm." + Environment.NewLine + "Very thin-walled rims about 2mm," + Environment.NewLine + "while deep-section rims often have about 3mm." + Environment.NewLine + "Up to 5mm possible with carbon rims." + Environment.NewLine + "With eyelets add about 0.5mm inside." + Environment.NewLine + "For more exact results the value has to be corrected.")
+        ToolTip1.SetToolTip(lblrimheight, "The profile height is usually given by the maker without eyelets." + Environment.NewLine + "If not, reduce the measure by about 0.8mm.")
+        ToolTip1.SetToolTip(lblodrim, "The outer diameter is estimated from the ETRTO figures on the rim bed (+11-12mm)." + Environment.NewLine + " For more exact results the value has to be corrected." + Environment.NewLine + "Rims with very low sidewalls such as NoTubes Flow Ex, Ryde Trace or Spank Spike have up to 3mm less (+9mm).")
+        ToolTip1.SetToolTip(lblerdestimate, "The value is for comparison only and is not used for the calculation." + Environment.NewLine + "Calculation: OD - 2x rim height + 2x wall thickness + 2x1.5mm nipple (spoke to slot)")
+        ToolTip1.SetToolTip(chkerdestimate, "For comparison, whether the ERD seems plausible. The ERD is estimated from profile height and ETRTO.")
+        chkerdestimate.Text = "Estimate ERD from profile height"
+        lblrimheight.Text = "Profile height (without eyelet)"
+        lblodrim.Text = "Outer diameter rim"
+        lblrimthick.Text = "Wall thickness incl. eyelet inside"
+        lblerdestimate.Text = "ERD estimated (display only)"
+        lblerddifference.Text = "Difference to ERD"
+        cmbhubmodel.Text = "<- Choose front/rear first"
+        GroupBox4.Text = "Hub"
+        lblold.Text = "Axle width OLD"
+        cmdhubsize.Text = "Measure the hub correctly?"
+        Label122.Text = "Right"
+        Label123.Text = "Left"
+        lbltk.Text = "Hub pitch circle diameter P.C.D. (d)"
+        lblwlwr.Text = "Hub outside - flange centre (A/B)"
+        lblwl2wr2.Text = "Flange centre - hub centre (WL/WR)"
+        lblhubhole.Text = "Spoke hole diameter (S)"
+        lblhubelongation.Text = "Widening flange and bend"
+        lblflangewidth.Text = "Flange thickness"
+        lblhubcor.Text = "Correction length hub seat"
+        Label149.Text = "Note: The measures the calculator needs are almost always identical for 135 and 142mm" + Environment.NewLine + "axles. Measuring again is recommended as a check."
+        Label191.Text = "For straightpull: cross +0.5x, spoke hole diam. = 0."
+
+        ToolTip1.SetToolTip(lblold, "Fitting width of the hub, e.g. front wheel 100mm." + Environment.NewLine + "Not needed for the calculation via W/L!")
+        ToolTip1.SetToolTip(lbltk, "Distance from hole centre to hole centre. Measure exactly!")
+        ToolTip1.SetToolTip(lblwlwr, "This measure is given from the outside to the centre of the flange. Easy to measure. Axle width is needed.")
+        ToolTip1.SetToolTip(lblwl2wr2, "This measure is now used as the standard, but is difficult to measure." + Environment.NewLine + "Can be calculated from the values distance hub outside to flange centre and axle width.")
+        ToolTip1.SetToolTip(lblflangewidth, "Only used to correct the flange distance, e.g. for radial spoking.")
+        ToolTip1.SetToolTip(lblhubhole, "Normal values 2,4 - 2,6mm. Set to 0mm for straightpull.")
+        ToolTip1.SetToolTip(lblhubcor, "How far is the spoke offset from the centre." + Environment.NewLine + "Only needed for straightpull and tangential angling." + Environment.NewLine + "Calculated from width of flange seat / 2 - 1mm spoke head." + Environment.NewLine + "May differ slightly with recessed spoke heads" + Environment.NewLine + "Example: Novatec 1mm, Mavic old 2mm, Mavic new 4mm.")
+        ToolTip1.SetToolTip(lblstraightpull, "Straightpull needs spokes without a bend! Cannot be combined with 2:1 spoking!")
+        ToolTip1.SetToolTip(lblhubelongation, "Only needed for J-bend spokes." + Environment.NewLine + "Denotes the elongation from widening of the bend and expansion of the flange." + Environment.NewLine + "Only calculated when the elongation calculation is enabled.")
+        ToolTip1.SetToolTip(lblhuboffset, "For information only." + Environment.NewLine + "States how many mm the flange is offset from the axle centre.")
+        chkspokecentral.Text = "Same spokes L/R"
+        GroupBox1.Text = "Spokes"
+        Label125.Text = "Left"
+        Label124.Text = "Right"
+        lbllace.Text = "Cross (add +0.5x for straightpull!)"
+        Label11.Text = "Number of spokes"
+        Label88.Text = "Spoke model"
+        lblspokeweight.Text = "Weight per spoke (std 260mm)"
+        lblspokehead.Text = "Ø head / distance neighbouring spoke"
+        lblspokevendortension.Text = "Tensile strength maker's figure"
+        GroupBox8.Text = "Calculated values"
+        lblspoketensioncalc.Text = "Chosen tension"
+        lblstress.Text = "Load while riding"
+        Label120.Text = "N compression"
+        Label121.Text = "N tension"
+        lblmaxspoketension.Text = "Elastic limit"
+        lblbreaktensionvendor.Text = "Tensile strength maker's figure absolute"
+        lblbreaktensionmeasured.Text = "Tensile strength measured"
+        lblspoketensionpercent.Text = "Spoke tension share L/R"
+        lblanglea.Text = "Angle alpha/beta/delta"
+        Label69.Text = "Lateral angle"
+        Label57.Text = "Calculate spoke elongation?"
+        lblspokeheadinside.Text = "All spokes with head inside?"
+        lblspokeheadoutside.Text = "All spokes with head outside"
+        chktwotoonespoking.Text = "2:1 spoke distribution rear (rim hole count needed, no straightpull possible!)"
+        ToolTip1.SetToolTip(lbllace, "For straightpull e.g. 2,5x or paired spoking decimal values are needed." + Environment.NewLine + "Paired spoking with spoke holes offset by 15 degrees: 24 spokes 2,25x or 1,25x, 20 spokes 2,29x or 1,29, 16 spokes 1,33x. At 20 degrees: 16 spokes 1,275x.")
+        ToolTip1.SetToolTip(lblspoketensioncalc, "In the left half the value is relative per 1mm² and on the right absolute in N." + Environment.NewLine + "The maximum tension is normally about 1200N." + Environment.NewLine + "Very old and light rims sometimes only 900N." + Environment.NewLine + "For road wheels with few spokes up to ~1600N are possible too.")
+        ToolTip1.SetToolTip(lblspoketensionpercent, "Shows the distribution of spoke tension L/R as a ratio.")
+        ToolTip1.SetToolTip(lblspokeweight, "Always give values per spoke at 260mm spoke length," + Environment.NewLine + "it is then scaled to the final length of the spoke.")
+        ToolTip1.SetToolTip(lblspokehead, "Experimental: left value diameter of the spoke head. Right value shows the distance of the spoke to the neighbouring spoke head.")
+        ToolTip1.SetToolTip(lblspokevendortension, "This value is not absolute (so relative), it applies to 1mm² spoke area.")
+        ToolTip1.SetToolTip(lblspokeheadinside, "This is recommended for radial spoking or generally when all spokes are threaded into the flange in one direction." + Environment.NewLine + "The flange distance thereby widens virtually by half a flange width per side.")
+        ToolTip1.SetToolTip(lblspokeheadoutside, "Caution: If the spokes are threaded into the flange this way, the lateral angle and the lateral stiffness are lower." + Environment.NewLine + "The flange distance thereby narrows virtually by half a flange width per side.")
+        ToolTip1.SetToolTip(lblanglea, "At which angle the spokes run to the hub." + Environment.NewLine + "For angle alpha the reference point is the centre between a spoke pair and the spoke itself." + Environment.NewLine + "Angle delta is the tangential exit angle of the spoke from the hub.")
+        ToolTip1.SetToolTip(lblmaxspoketension, "Maximum  spoke tension in the elastic range without regard to the rim." + Environment.NewLine + "DT and Sapim reach about 85% and 70% of the maximum tensile strength stated by the maker." + Environment.NewLine + "Value is multiplied by the cross-sectional area.")
+        ToolTip1.SetToolTip(lblbreaktensionvendor, "Maximum tensile strength according to the maker in the plastic range within uniform elongation and before elongation at break." + Environment.NewLine + "Tensile strength of the spoke in N/mm² x cross-sectional area.")
+        ToolTip1.SetToolTip(lblbreaktensionmeasured, "Maximum measured tensile strength from the force/displacement diagram." + Environment.NewLine + "Values derived from measuring DT Aerolite and Sapim CX-Ray." + Environment.NewLine + "The actually measured tensile strength is 14% above the maker's figure for DT Aerolite and 6% for Sapim CX-Ray." + Environment.NewLine + "With other spokes the values could be wrong, but the material grade is unchanged." + Environment.NewLine + "The values are shown for information only and are meant to show that DT states its figures somewhat lower." + Environment.NewLine + "The different makers' figures mean that the factors for the elastic limit differ so much (Sapim 70% vs. DT 85%)")
+        ToolTip1.SetToolTip(chktwotoonespoking, "Special mode to calculate spoke lengths for 2:1, typically" + Environment.NewLine + "the drive side has twice as many spokes as the left. Does not work with straightpull!" + Environment.NewLine + "Needs the odd rim hole count, e.g. 21." + Environment.NewLine + "Changes angle alpha on the right side." + Environment.NewLine + "Works only on the rear wheel!")
+        ToolTip1.SetToolTip(lblstress, "According to DT http://www.freepatentsonline.com/EP1169182.html :" + Environment.NewLine + "The load in kg is spread over 1/5 of the spokes, on tension and compression spokes each" + Environment.NewLine + "e.g. 900N(92kg), 32 spokes would be 3 tension spokes of 300N and 3 compression spokes of 300N.")
+        GroupBoxLength.Text = "Parameters for spoke elongation"
+        Label63.Text = "Left"
+        Label77.Text = "Right"
+        lblemod.Text = "E-modulus spoke"
+        Label62.Text = "Thickened ends"
+        chkleftspokethickends.Text = "yes/no"
+        chkrightspokethickends.Text = "yes/no"
+        Label39.Text = "Length thickened head part"
+        Label41.Text = "Diameter head part Ø"
+        Label79.Text = "Length thickened lower part"
+        Label70.Text = "Diameter lower part Ø"
+        Label56.Text = "Bladed spokes"
+        chkleftspokeblade.Text = "yes/no"
+        chkrightspokeblade.Text = "yes/no"
+        Label44.Text = "Width middle part"
+        Label45.Text = "Thickness middle part"
+        Label40.Text = "Diameter middle part Ø"
+        Label59.Text = "Cross-sectional area middle part"
+        ToolTip1.SetToolTip(lblemod, "Sapim AISI302 X3 CrNiN 18/8, DT X12 CrNi 18/10 approx 170000N/mm²" + Environment.NewLine + "Determined from force/displacement diagram DT Aerolite and Sapim CX-Ray")
+        GroupBox2.Text = "Nipples"
+        Label127.Text = "Left"
+        Label126.Text = "Right"
+        Label14.Text = "Shortening spoke length **"
+        lblnipplevendor.Text = "Nipple *"
+        lblnipplemat.Text = "Material ***"
+        lblnippleshims.Text = "Nipple washer thickness"
+        cmbleftnipplemat.Text = "Brass"
+        cmbleftnipplemat.Items.Clear()
+        cmbleftnipplemat.Items.Add("Aluminium")
+        cmbleftnipplemat.Items.Add("Brass")
+        cmbrightnipplemat.Text = "Brass"
+        cmbrightnipplemat.Items.Clear()
+        cmbrightnipplemat.Items.Add("Aluminium")
+        cmbrightnipplemat.Items.Add("Brass")
+        ToolTip1.SetToolTip(Label14, "Positive values stand for a shortening, negative for a lengthening.")
+        ToolTip1.SetToolTip(lblnipplevendor, "Only choose special nipples such as Sapim DS, DT Squorx if the ERD was measured with standard nipples!")
+        ToolTip1.SetToolTip(lblnipplemat, "Alu nipples can only be tightened to a limited degree and are more sensitive to corrosion." + Environment.NewLine + "Used for the weight calculation.")
+        ToolTip1.SetToolTip(lblnippleshims, "Washers, e.g. Sapim, are used with rims without eyelets and high spoke tensions or thin rim beds." + Environment.NewLine + "Standard Sapim 0,5mm, MG/HM 0.7mm, PHR 0.9mm." + Environment.NewLine + "DT states the ERD incl. washers, Newmen only since end of 22.")
+        Label15.Text = "Only change the nipples if the ERD was measured with different (standard) nipples! So for Syntace rims do *not* choose the ABS nipples!"
+        Label20.Text = "Only change washers if the ERD was measured without them. DT already states the ERD with washers. Newmen does this from 2022."
+        Label147.Text = "* With DT 14mm and Sapim 16mm the thread starts 1mm earlier, with DT 16mm 2mm earlier. With the Sapim DS 14mm the spoke must be at least 2mm longer, as the nipple is 2mm shorter in its front part than a standard nipple. The Sapim DS 16mm on the other hand behaves like a normal nipple with a +3mm thread at the end."
+        Label199.Text = "** Negative values stand for a lengthening, positive for a shortening. Only with long brass nipples should one choose the spoke length shorter, as otherwise 1. the thread of the spoke is damaged and 2. the nipple does not threaten to tear off, as with alu."
+        Label159.Text = "*** With alu nipples the spoke should for stability reach at least to the start of the slot (7mm thread = 14 thread turns), otherwise the head could be sheared off. This field is only used for the weight calculation."
+        Label72.Text = "Cross"
+        GroupBox6.Text = "Result without spoke elongation"
+        Label129.Text = "Left"
+        Label128.Text = "Right"
+        lblresspoke1.Text = "Spoke length without correction"
+        Label95.Text = "Weight"
+        GroupBox10.Text = "Correction factor"
+        lbltirepress.Text = "Consider tyre pressure in spoke elongation"
+        chktirepress.Text = "yes/no"
+        lbltensionwotire.Text = "Tension without tyre"
+        lbltensionwtire.Text = "Tension with tyre pressure"
+        GroupBox5.Text = "Result taking spoke elongation into account without mounted tyre"
+        Label106.Text = "Spring constant c middle part"
+        Label64.Text = "Elongation spokes middle"
+        Label78.Text = "Elongation spokes ends"
+        Label109.Text = "Elongation total"
+        Label6.Text = "Elongation percent"
+        Label28.Text = "Widening flange+spoke bend"
+        Label92.Text = "Tip: With alu nipples the length should not turn out too short, the spoke should generally reach at least to the nipple slot. 7mm minimum thread engagement (14 thread turns). The rounded length depends on how the ERD was measured! If the nipple slot was empty when measuring the ERD, the spoke length should not be rounded down. Conversely do not round up."
+        lblresspoke2.Text = "Exact spoke length with correct."
+        lblresspoke3.Text = "Rounded to *even* length"
+        ToolTip1.SetToolTip(lbltirepress, "Caution: Tension values apply to the inflated tyre and spoke lengths without tyre when the checkbox is enabled!")
+        ToolTip1.SetToolTip(lblresspoke1, "Values incl. nipple correction values and any hub seat correction values for straightpull.")
+        ToolTip1.SetToolTip(lblresspoke2, "Spoke length with correction for spoke elongation and widening at the flange or bend.")
+        ToolTip1.SetToolTip(lblresspoke3, "Even lengths do not necessarily have to be used for spokes, this is only an aid to the choice, because mostly only even lengths are available. Values rounded down by 0.5mm or more in orange, by 1mm or more in red.")
+        ToolTip1.SetToolTip(Label106, "How many N are needed to move the spoke by 1mm.")
+        Label136.Text = "Left"
+        Label137.Text = "Right"
+        Label24.Text = "Spokes crossed under"
+        Label161.Text = "Spoke length"
+        Label142.Text = "Pitch"
+        Label75.Text = "Pitch corrected"
+        Label155.Text = "Free spoke length"
+        Label158.Text = "Spoke weight"
+        Label144.Text = "Spoke tension"
+        ToolTip1.SetToolTip(Label142, "Calculated by mathematical formula")
+        ToolTip1.SetToolTip(Label75, "Based on values from a tensiometer")
+        ToolTip1.SetToolTip(lbltensio, "Determining spoke tension by pitch. More tightly tensioned spokes" + Environment.NewLine + "produce a higher tone than low-tensioned spokes. This can be used" + Environment.NewLine + "to determine spoke tension without a tensiometer. To do so, pluck the spoke in the middle" + Environment.NewLine + "lightly with the index finger (spoke under the nail) while holding the neighbouring spoke" + Environment.NewLine + "to keep it from vibrating along, as otherwise the tone is falsified." + Environment.NewLine + "The exact pitch can also be captured with a smartphone, e.g. via the Android " + Environment.NewLine + "Spectrum Analyze app. Capturing the tones exactly takes some practice in plucking. " + Environment.NewLine + "Calculating the pitch needs the exact weight of the spoke, spoke length, " + Environment.NewLine + "spoke tension and the cross count. The corrected pitch is based" + Environment.NewLine + "on a comparison with a Parktool tensiometer and in series of measurements with one" + Environment.NewLine + "spoke and various tensions reaches a max. deviation of about 5% on average." + Environment.NewLine + "To check the accuracy of the recording device (phone), play a 440Hz tone on the PC." + Environment.NewLine + "So far there are no empirical values for bladed spokes with crossing.")
+
+        Label169.Text = "Spoke length"
+        Label184.Text = "Spoke model"
+        Label170.Text = "Spoke weight 260mm"
+        Label185.Text = "Spoke weight"
+        Label179.Text = "Pitch measured"
+        Label173.Text = "Free spoke length"
+        Label178.Text = "Spoke tension"
+        ToolTip1.SetToolTip(Label170, "Weight of a spoke at 260mm from the table")
+        ToolTip1.SetToolTip(Label185, "Spoke weight converted to the real length, calculated automatically")
+        ToolTip1.SetToolTip(Label179, "Determine pitch with Android CheckSpoke on the long free spoke length")
+        ToolTip1.SetToolTip(Label173, "Long free part between crossing point and start of nipple. The shorter, the higher the tone.")
+
+        warnestimateerd = "ERD correct? Click on estimate ERD to see the estimated ERD"
+        warnspokeanglel = "Tangential angle of the left spokes higher than 90 degrees!"
+        warnspokeangler = "Tangential angle of the right spokes higher than 90 degrees!"
+        warnspokedistl = "Left spokes overlap with neighbouring spoke at the spoke head!"
+        warnspokedistr = "Right spokes overlap with neighbouring spoke at the spoke head!"
+        warnhubchange = " Don't forget: check number of spokes and cross!"
+        warnmaxlefttension = " Left tension above elastic range!"
+        warnmaxlefttensiondrive = " Left tension while riding higher than elastic range!"
+        warnmaxrighttension = " Right tension above elastic range!"
+        warnmaxrighttensiondrive = " Right tension while riding higher than elastic range!"
+        warnrimtension = "Tension unusually high at rim! Compression > 6500N"
+        warnpreheader = "Please enter all necessary parameters! Missing: "
+        warnmissspoketension = "# Right spoke tension missing"
+        warnmissleftemod = "# Left E-modulus missing"
+        warnmissrightemod = "# Right E-modulus missing"
+        warnmissleftspokearea = "# Left cross-sectional area middle part missing"
+        warnmissrightspokearea = "# Right cross-sectional area middle part missing"
+        warntire = "# Tension applies to inflated tyre, spoke lengths without tyre!"
+        warnmisshubwidth = " # Hub fitting width missing, because distance A/B was chosen"
+        warnnippleanglel = "# Left nipple tilt very high"
+        warnnippleangler = "# Right nipple tilt very high"
+        warnmisserd = " # Rim ERD"
+        warnmisstk = " # Hub pitch circle diameter P.C.D. (d)"
+        warnmisswlwr = " # Flange centre - hub centre (WL/WR)"
+        warnmisshubhole = " # Hub spoke hole diameter (S)"
+        warnmisslace = " # Cross"
+        warnmissspokecount = " # Number of spokes"
+        warnmissrimhole = "# Rim hole count missing"
+
+        My.Forms.Dialog3.chkdisableautoupdatenotification.Text = "Disable notification"
+    End Sub
+
+
 End Class

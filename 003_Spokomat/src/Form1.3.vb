@@ -40,7 +40,7 @@ Partial Public Class Form1
     ''' The two flange options exclude each other. Option 1 edits wl1/wr1 and locks wl2/wr2.
     ''' Unchecking it leaves the fields as they are.
     ''' </summary>
-    Private Sub chkflange1_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkflange1_CheckedChanged(sender As Object, e As EventArgs) Handles chkflange1.CheckedChanged
         If chkflange1.CheckState = CheckState.Checked Then
             txtleftwl1.Visible = True
             txtrightwr1.Visible = True
@@ -53,7 +53,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub chkflange2_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkflange2_CheckedChanged(sender As Object, e As EventArgs) Handles chkflange2.CheckedChanged
         If chkflange2.CheckState = CheckState.Checked Then
             ' With option 2 the flange distances are entered directly, so the hub width preset is
             ' cleared and locked.
@@ -71,7 +71,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chkspokeelongate_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkspokeelongate_CheckedChanged(sender As Object, e As EventArgs) Handles chkspokeelongate.CheckedChanged
         If chkspokeelongate.CheckState = CheckState.Unchecked Then
             GroupBoxLength.Visible = False
             GroupBox5.Visible = False
@@ -81,7 +81,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chkspokestraightpull_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkspokestraightpull_CheckedChanged(sender As Object, e As EventArgs) Handles chkspokestraightpull.CheckedChanged
         If chkspokestraightpull.CheckState = CheckState.Unchecked Then
 
             ' 99 marks "no lace value saved", so it must never be a real lace count.
@@ -163,7 +163,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chkleftspokeblade_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkleftspokeblade_CheckedChanged(sender As Object, e As EventArgs) Handles chkleftspokeblade.CheckedChanged
         If chkleftspokeblade.CheckState = CheckState.Unchecked Then
             ' normal single blade
             txtleftspokewidth.Visible = False
@@ -186,7 +186,7 @@ Partial Public Class Form1
         calcarealeft()
     End Sub
 
-    Private Sub chkrightspokeblade_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkrightspokeblade_CheckedChanged(sender As Object, e As EventArgs) Handles chkrightspokeblade.CheckedChanged
         If chkrightspokeblade.CheckState = CheckState.Unchecked Then
             ' normal single blade
             txtrightspokewidth.Visible = False
@@ -207,7 +207,7 @@ Partial Public Class Form1
         calcarearight()
     End Sub
 
-    Private Sub chkleftspokethickends_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkleftspokethickends_CheckedChanged(sender As Object, e As EventArgs) Handles chkleftspokethickends.CheckedChanged
         If chkleftspokethickends.CheckState = CheckState.Checked Then
             txtleftspokeheadlength.Visible = True
             txtleftspokeheadsquare.Visible = True
@@ -221,7 +221,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chkrightspokethickends_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkrightspokethickends_CheckedChanged(sender As Object, e As EventArgs) Handles chkrightspokethickends.CheckedChanged
         If chkrightspokethickends.CheckState = CheckState.Checked Then
             txtrightspokeheadlength.Visible = True
             txtrightspokeheadsquare.Visible = True
@@ -235,7 +235,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chk3mmerd_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chk3mmerd_CheckedChanged(sender As Object, e As EventArgs) Handles chk3mmerd.CheckedChanged
         If chk3mmerd.CheckState = CheckState.Checked Then
             chkerdaddcustom.Checked = False
             ' Always adds to erdcache, not to the ERD shown, so toggling on and off never stacks
@@ -252,7 +252,7 @@ Partial Public Class Form1
     ''' The custom addition is likewise added to erdcache. Each edit recomputes from the base
     ''' instead of adding to the last result.
     ''' </summary>
-    Private Sub txterdaddcustom_textchanged(sender As Object, e As EventArgs)
+    Private Sub txterdaddcustom_textchanged(sender As Object, e As EventArgs) Handles txterdaddcustom.TextChanged
         If chkerdaddcustom.CheckState = CheckState.Unchecked Then
             If erdcache > 0 And txtrimerd.Text > "0" Then
                 txtrimerd.Text = erdcache
@@ -277,7 +277,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chkcustomrim_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkcustomrim_CheckedChanged(sender As Object, e As EventArgs) Handles chkcustomrim.CheckedChanged
         ' A custom rim has no base ERD to add to, so both adders are cleared and locked. ERD and
         ' weight are reset to 0 for manual entry.
         If chkcustomrim.CheckState = CheckState.Checked Then
@@ -302,29 +302,29 @@ Partial Public Class Form1
     ''' <summary>
     ''' Head inside and head outside exclude each other; both may be left unchecked.
     ''' </summary>
-    Private Sub chkleftheadinside_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkleftheadinside_CheckedChanged(sender As Object, e As EventArgs) Handles chkleftheadinside.CheckedChanged
         If chkleftheadinside.CheckState = CheckState.Checked Then
             chkleftheadoutside.Checked = False
         End If
     End Sub
-    Private Sub chkleftheadoutside_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkleftheadoutside_CheckedChanged(sender As Object, e As EventArgs) Handles chkleftheadoutside.CheckedChanged
         If chkleftheadoutside.CheckState = CheckState.Checked Then
             chkleftheadinside.Checked = False
         End If
     End Sub
 
-    Private Sub chkrightheadinside_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkrightheadinside_CheckedChanged(sender As Object, e As EventArgs) Handles chkrightheadinside.CheckedChanged
         If chkrightheadinside.CheckState = CheckState.Checked Then
             chkrightheadoutside.Checked = False
         End If
     End Sub
-    Private Sub chkrightheadoutside_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkrightheadoutside_CheckedChanged(sender As Object, e As EventArgs) Handles chkrightheadoutside.CheckedChanged
         If chkrightheadoutside.CheckState = CheckState.Checked Then
             chkrightheadinside.Checked = False
         End If
     End Sub
 
-    Private Sub chktirepress_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chktirepress_CheckedChanged(sender As Object, e As EventArgs) Handles chktirepress.CheckedChanged
         If chktirepress.CheckState = CheckState.Checked Then
             ' The warning is appended, not replaced, so earlier warnings stay in the status bar.
             ' Unchecking removes nothing.
@@ -333,7 +333,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chkspokecentral_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkspokecentral_CheckedChanged(sender As Object, e As EventArgs) Handles chkspokecentral.CheckedChanged
         ' Central spoking reuses the left settings for the right side and locks the right inputs.
         ' ComboBox1 is copied once, at the moment of checking.
         If chkspokecentral.CheckState = CheckState.Checked Then
@@ -366,7 +366,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chkhubcustom_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkhubcustom_CheckedChanged(sender As Object, e As EventArgs) Handles chkhubcustom.CheckedChanged
         If chkhubcustom.CheckState = CheckState.Checked Then
             txthubcomment.ReadOnly = False
             ' Straight-pull is cleared first so its defaults are applied before the custom hub
@@ -400,7 +400,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chkerdestimate_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkerdestimate_CheckedChanged(sender As Object, e As EventArgs) Handles chkerdestimate.CheckedChanged
         If chkerdestimate.CheckState = CheckState.Checked Then
             grpestimateerd.Visible = True
         Else
@@ -408,13 +408,13 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub chktwotoonespoking_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chktwotoonespoking_CheckedChanged(sender As Object, e As EventArgs) Handles chktwotoonespoking.CheckedChanged
         If chktwotoonespoking.CheckState = CheckState.Checked Then
             chkspokestraightpull.Checked = False
         End If
     End Sub
 
-    Private Sub cmbleftnipple_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbleftnipple_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbleftnipple.SelectedIndexChanged
 
         txtresleftnipplelength.ReadOnly = True
         ' The "Sqorx" and "DS" tests must come before the plain length tests, because names such
@@ -441,7 +441,7 @@ Partial Public Class Form1
 
         ' Exact-name presets for the nipple length correction. A name not listed keeps the
         ' previous value but stays read-only; only "Custom" unlocks the field.
-        If cmbleftnipple.Text = "AC " Then txtresleftnipplelength.Text = "-2"
+        If cmbleftnipple.Text = "AC" Then txtresleftnipplelength.Text = "-2"
         If cmbleftnipple.Text = "AC reverse" Then txtresleftnipplelength.Text = "-1" & Separator & "5"
         If cmbleftnipple.Text = "CN AC144 14mm" Then txtresleftnipplelength.Text = "-2" & Separator & "3"
         If cmbleftnipple.Text = "Custom" Then
@@ -473,7 +473,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same mapping as the left nipple handler; the two lists must be kept identical.
     ''' </summary>
-    Private Sub cmbrightnippl_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbrightnippl_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbrightnipple.SelectedIndexChanged
 
         txtresrightnipplelength.ReadOnly = True
         If cmbrightnipple.Text.Contains("Sqorx") Then
@@ -496,7 +496,7 @@ Partial Public Class Form1
             rightnippleoverspoke = 10.5
         End If
 
-        If cmbrightnipple.Text = "AC " Then txtresrightnipplelength.Text = "-2"
+        If cmbrightnipple.Text = "AC" Then txtresrightnipplelength.Text = "-2"
         If cmbrightnipple.Text = "AC reverse" Then txtresrightnipplelength.Text = "-1" & Separator & "5"
         If cmbrightnipple.Text = "CN AC144 14mm" Then txtresrightnipplelength.Text = "-2" & Separator & "3"
         If cmbrightnipple.Text = "Custom" Then
@@ -524,20 +524,20 @@ Partial Public Class Form1
         If cmbrightnipple.Text = "Syntace ABS" Then txtresrightnipplelength.Text = "-2"
     End Sub
 
-    Private Sub cmbleftnipplemat_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbleftnipplemat_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbleftnipplemat.SelectedIndexChanged
         ' Nipple material is copied from left to right only; changing the right side does not copy
         ' back.
         cmbrightnipplemat.Text = cmbleftnipplemat.Text
     End Sub
 
-    Private Sub cmbleftspokemodelpitch_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbleftspokemodelpitch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbleftspokemodelpitch.SelectedIndexChanged
         ' Fills the pitch weight field from the Spokes entry for the selected model name.
         Dim s As structSpoke = Spokes(cmbleftspokemodelpitch.Text)
         Me.txtleftspokeweightpitch.Text = s.weight.ToString()
     End Sub
 
 
-    Private Sub cmbrightspokemodelpitch_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbrightspokemodelpitch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbrightspokemodelpitch.SelectedIndexChanged
         Dim s As structSpoke = Spokes(cmbrightspokemodelpitch.Text)
         Me.txtrightspokeweightpitch.Text = s.weight.ToString()
     End Sub

@@ -1,7 +1,7 @@
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
         ' When chkspokecentral is checked, the right side takes the same spoke as the left.
         If chkspokecentral.CheckState = CheckState.Checked Then
             ComboBox2.Text = ComboBox1.Text
@@ -35,7 +35,7 @@ Partial Public Class Form1
         chkleftspokeblade.Checked = lefspoke.bladed
     End Sub
 
-    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         Dim rigspoke As structSpoke
         rigspoke = Spokes(ComboBox2.Text)
         txtrightspokeemod.Text = rigspoke.emod.ToString
@@ -61,7 +61,7 @@ Partial Public Class Form1
         chkrightspokeblade.Checked = rigspoke.bladed
     End Sub
 
-    Private Sub cmbrimmodel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbrimmodel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbrimmodel.SelectedIndexChanged
 
         ' Everything is reset first, so a rim missing from the data leaves zeros and empty fields
         ' instead of the previous rim's values.
@@ -136,7 +136,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub cmbhubmodel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbhubmodel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbhubmodel.SelectedIndexChanged
 
         ' Nothing happens until a hub type is chosen, since the type decides which hub list is
         ' read.
@@ -247,7 +247,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub cmbrimtype_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cmbrimtype_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbrimtype.TextChanged, cmbrimtype.SelectedIndexChanged
 
         ' The list is cleared before reloading so models of the previous type don't stay
         ' selectable.
@@ -281,7 +281,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub cmbhubvrhr_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbhubvrhr_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbhubvrhr.SelectedIndexChanged
 
         ' Models are cleared before reloading so the previous type's hubs don't remain in the
         ' list.
@@ -306,7 +306,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub cmbleftspokecount_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmbleftspokecount_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbleftspokecount.SelectedIndexChanged
 
         ' When chkspokecentral is checked, the right count mirrors the left before the total is
         ' formed.
@@ -322,27 +322,27 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub NabeOffsetConvertToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NabeOffsetConvertToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NabeOffsetConvertToolStripMenuItem.Click
         Form6.Show()
     End Sub
 
-    Private Sub QuickSpokeCalcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub QuickSpokeCalcToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuickSpokeCalcToolStripMenuItem.Click
         Form2.Show()
     End Sub
 
-    Private Sub SpendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SpendenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpendenToolStripMenuItem.Click
         Form3.Show()
     End Sub
 
-    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutToolStripMenuItem.Click
         AboutBox1.Show()
     End Sub
 
-    Private Sub ReadmeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReadmeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReadmeToolStripMenuItem.Click
         Readme.Show()
     End Sub
 
-    Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateToolStripMenuItem.Click
         Web_Update.Main()
         ' Updatecheck is read right after Web_Update.Main() returns. Any value other than "nope"
         ' or "yes" is reported as an error.
@@ -356,7 +356,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub AutomatischeUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AutomatischeUpdatesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutomatischeUpdatesToolStripMenuItem.Click
         'Setting von 0 auf 1 umstellen
         If AutomatischeUpdatesToolStripMenuItem.CheckState = CheckState.Checked Then
             ' Stored as 1 or 0 rather than True or False.
@@ -366,7 +366,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PopupInstallerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PopupInstallerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopupInstallerToolStripMenuItem.Click
         'Setting von 0 auf 1 umstellen
         If PopupInstallerToolStripMenuItem.CheckState = CheckState.Checked Then
             My.Settings.AutoInstallPopup = 1
@@ -375,7 +375,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OpenDataFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenDataFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenDataFolderToolStripMenuItem.Click
         ' This opens the folder the program runs from, not a separate user folder.
         Process.Start("explorer.exe", AppDomain.CurrentDomain.BaseDirectory)
     End Sub
@@ -456,7 +456,7 @@ Partial Public Class Form1
         GroupBox12.Visible = False
     End Sub
 
-    Private Sub AdvancedModeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AdvancedModeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AdvancedModeToolStripMenuItem.Click
         If AdvancedModeToolStripMenuItem.CheckState = CheckState.Checked Then
             Advanced()
         Else
@@ -464,14 +464,14 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DeutschToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeutschToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeutschToolStripMenuItem.Click
         Langde()
         ' The two language settings are kept as a pair, with exactly one set to 1.
         My.Settings.English = 0
         My.Settings.German = 1
     End Sub
 
-    Private Sub EnglishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EnglishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishToolStripMenuItem.Click
         Langen()
         My.Settings.English = 1
         My.Settings.German = 0
