@@ -28,23 +28,21 @@ Module Forms
         Return f.Controls.Find(name, True)(0)
     End Function
 
-    ''' <summary>Clicks a button and returns the text of the message box it opens, or Nothing.</summary>
-    Function ClickForMessage(ByVal button As Button) As String
+    ''' <summary>Clicks a button or menu item and returns the text of the message box it opens, or Nothing.</summary>
+    Function ClickForMessage(ByVal clickable As Object) As String
         Dim shown As String = Nothing
-        Dim owner = button.FindForm()
+        Dim before = Application.OpenForms.Cast(Of Form)().ToList()
         Dim t As New Windows.Forms.Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                t.Stop()
-                               For Each o As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                   If o IsNot owner Then
-                                       ' Mono draws the message box text itself, so it is read from the box's own fields.
-                                       shown = String.Join(" ", o.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(o)))
-                                       o.Close()
-                                   End If
+                               For Each o As Form In Application.OpenForms.Cast(Of Form)().Except(before).ToList()
+                                   ' Mono draws the message box text itself, so it is read from the box's own fields.
+                                   shown = String.Join(" ", o.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(o)))
+                                   o.Close()
                                Next
                            End Sub
         t.Start()
-        button.PerformClick()
+        clickable.PerformClick()
         t.Stop()
         Return shown
     End Function
@@ -62,4 +60,14 @@ Module Spokomat3
     Sub Pick(ByVal box As ComboBox, ByVal item As String)
         box.SelectedIndex = box.Items.IndexOf(item)
     End Sub
+
+    ''' <summary>What the browser and file manager stand-ins were asked to open, waiting a moment for them.</summary>
+    Function Opened() As String
+        Dim log = Environment.GetEnvironmentVariable("STUB_OPENED")
+        For i = 1 To 50
+            If File.Exists(log) Then Return File.ReadAllText(log)
+            Thread.Sleep(100)
+        Next
+        Return ""
+    End Function
 End Module
