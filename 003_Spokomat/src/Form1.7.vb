@@ -129,6 +129,8 @@ Partial Public Class Form1
                                   If(straight, Num(txtrighthubcor.Text), 0), Num(txtrightspokehead.Text), rightnippleoverspoke)
         Dim spoke1l = left.length - holel / 2 - Num(txtresleftnipplelength.Text) - CDbl(numleftnippleshims.Value)
         Dim spoke1r = right.length - holer / 2 - Num(txtresrightnipplelength.Text) - CDbl(numrightnippleshims.Value)
+        Label193.Text = cmbleftlace.Text
+        Label194.Text = cmbrightlace.Text
         txtresleftspoke1.Text = Math.Round(spoke1l, 1)
         txtresrightspoke1.Text = Math.Round(spoke1r, 1)
         anglealphal = left.alpha

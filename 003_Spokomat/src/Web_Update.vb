@@ -10,7 +10,7 @@ Public Module Web_Update
     Public Sub Main()
         Updatecheck = ""
         Try
-            Dim reply = New System.Net.WebClient().DownloadString(My.Settings.UpdateUrl)
+            Dim reply = New System.Net.WebClient With {.Encoding = System.Text.Encoding.UTF8}.DownloadString(My.Settings.UpdateUrl)
             Dim lines = reply.Split(New String() {vbCrLf, vbLf}, 2, StringSplitOptions.None)
             Versioninfo = If(lines.Length > 1, lines(1).Trim(), "")
             If New Version(lines(0).Trim()) > My.Application.Info.Version Then
