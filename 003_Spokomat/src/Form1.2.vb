@@ -317,6 +317,8 @@ Partial Public Class Form1
         warnmisslace = " # Kreuzung"
         warnmissspokecount = " # Anzahl Speichen"
         warnmissrimhole = "# Felgenlochzahl fehlt"
+        warnloadnosetup = "Keine Setup-Datei: "
+        warnloadmissing = "Setup geladen, es fehlen Werte für:"
 
         'Dialog3
         My.Forms.Dialog3.chkdisableautoupdatenotification.Text = "Benachrichtigung deaktivieren"
@@ -569,6 +571,8 @@ Partial Public Class Form1
         warnmisslace = " # Cross"
         warnmissspokecount = " # Number of spokes"
         warnmissrimhole = "# Rim hole count missing"
+        warnloadnosetup = "Not a setup file: "
+        warnloadmissing = "Setup loaded, values missing for:"
 
         My.Forms.Dialog3.chkdisableautoupdatenotification.Text = "Disable notification"
     End Sub

@@ -35,6 +35,7 @@ Partial Public Class Form1
         End If
         laceleftbuffer = 99
         lacerightbuffer = 99
+        startsetup = SetupValues()
 
         If My.Settings.Donate = 1 Then Form3.Show()
         If My.Settings.AutoUpdate = 1 Then
