@@ -10,4 +10,5 @@ python3 -m http.server 8731 --bind 127.0.0.1 --directory stubs/update >/dev/null
 server=$!
 trap 'kill $server' EXIT
 export LANG=de_DE.UTF-8 MONO_IOMAP=all PATH="$PWD/stubs/path:$PATH" STUB_OPENED="$PWD/tests/bin/opened.log" STUB_MCI="$PWD/tests/bin/mci.log"
-xvfb-run -a mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" tests/bin/Debug/net48/Tests.dll -noshadow
+# A random display number keeps clear of other X servers that may share this machine.
+xvfb-run -a -n $((100 + RANDOM % 800)) mono "$HOME/.nuget/packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" tests/bin/Debug/net48/Tests.dll -noshadow

@@ -16,6 +16,28 @@ Public Class SpokomatStartTests
     End Sub
 
     <Fact>
+    Public Sub SetupMenuItemsStoreTheirCheckMarks()
+        Dim settings = Spokomat.My.MySettings.Default
+        Try
+            f.AutomatischeUpdatesToolStripMenuItem.PerformClick()
+            Assert.Equal(0, settings.AutoUpdate)
+            f.PopupInstallerToolStripMenuItem.PerformClick()
+            Assert.Equal(0, settings.AutoInstallPopup)
+            f.AdvancedModeToolStripMenuItem.PerformClick()
+            Assert.Equal(0, settings.Advanced)
+            Assert.Equal("", f.TabControl1.TabPages(4).Text)
+            Assert.False(f.chkspokeelongate.Checked)
+            f.AdvancedModeToolStripMenuItem.PerformClick()
+            Assert.Equal(1, settings.Advanced)
+            Assert.Equal("Längung", f.TabControl1.TabPages(4).Text)
+        Finally
+            settings.AutoUpdate = 1
+            settings.AutoInstallPopup = 1
+            settings.Advanced = 1
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RimModelGivesErdWithItsAdd()
         Pick(f.cmbrimtype, "622")
         Pick(f.cmbrimmodel, "Mavic Open Pro")
