@@ -38,6 +38,34 @@ Public Class SpokomatStartTests
     End Sub
 
     <Fact>
+    Public Sub SettingsAreReadBackFromTheSavedFile()
+        Dim settings = Spokomat.My.MySettings.Default
+        Dim url = settings.UpdateUrl
+        Try
+            f.EnglishToolStripMenuItem.PerformClick()
+            f.AdvancedModeToolStripMenuItem.PerformClick()
+            f.AutomatischeUpdatesToolStripMenuItem.PerformClick()
+            f.PopupInstallerToolStripMenuItem.PerformClick()
+            f.SpendenToolStripMenuItem.PerformClick()
+            Spokomat.My.MyProject.Forms.Form3.CheckBox1.Checked = True
+            Spokomat.My.MyProject.Forms.Form3.Close()
+            settings.Save()
+            settings.Reload()
+            Assert.Equal({1, 0, 0, 0, 1}, {settings.English, settings.Advanced, settings.AutoUpdate, settings.AutoInstallPopup, settings.Donate})
+            Assert.Equal(url, settings.UpdateUrl)
+
+            Dim restarted = Start()
+            Assert.Equal("Help", restarted.TestToolStripMenuItem2.Text)
+            Assert.False(restarted.AdvancedModeToolStripMenuItem.Checked)
+            Assert.False(restarted.PopupInstallerToolStripMenuItem.Checked)
+            Assert.True(Spokomat.My.MyProject.Forms.Form3.CheckBox1.Checked)
+        Finally
+            settings.Reset()
+            settings.Save()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RimModelGivesErdWithItsAdd()
         Pick(f.cmbrimtype, "622")
         Pick(f.cmbrimmodel, "Mavic Open Pro")

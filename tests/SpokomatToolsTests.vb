@@ -28,14 +28,18 @@ Public Class SpokomatToolsTests
             f.UpdateToolStripMenuItem.PerformClick()
             Assert.True(Spokomat.My.MyProject.Forms.Dialog3.Visible)
             Assert.StartsWith("Spokomat 1.1.0", Spokomat.My.MyProject.Forms.Dialog3.lblversioninfo.Text)
+            Spokomat.My.MyProject.Forms.Dialog3.chkdisableautoupdatenotification.Checked = True
+            Assert.Equal(0, Spokomat.My.MySettings.Default.AutoInstallPopup)
+            Assert.False(Spokomat.My.MyProject.Forms.Form1.PopupInstallerToolStripMenuItem.Checked)
             Dim same = Path.GetTempFileName()
             File.WriteAllText(same, GetType(Form1).Assembly.GetName().Version.ToString & vbLf & "same")
-            Spokomat.My.MySettings.Default.UpdateUrl = New Uri(same).AbsoluteUri
+            Spokomat.My.MySettings.Default("UpdateUrl") = New Uri(same).AbsoluteUri
             Assert.Contains("There is no new update.", ClickForMessage(f.UpdateToolStripMenuItem))
-            Spokomat.My.MySettings.Default.UpdateUrl = "http://127.0.0.1:9/version.txt"
+            Spokomat.My.MySettings.Default("UpdateUrl") = "http://127.0.0.1:9/version.txt"
             Assert.Contains("Something went wrong", ClickForMessage(f.UpdateToolStripMenuItem))
         Finally
-            Spokomat.My.MySettings.Default.UpdateUrl = url
+            Spokomat.My.MySettings.Default("UpdateUrl") = url
+            Spokomat.My.MySettings.Default.AutoInstallPopup = 1
         End Try
     End Sub
 

@@ -15,5 +15,6 @@ Public Class Dialog3
 
     Private Sub chkdisableautoupdatenotification_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkdisableautoupdatenotification.CheckedChanged
         My.Settings.AutoInstallPopup = If(chkdisableautoupdatenotification.Checked, 0, 1)
+        Form1.PopupInstallerToolStripMenuItem.Checked = Not chkdisableautoupdatenotification.Checked
     End Sub
 End Class

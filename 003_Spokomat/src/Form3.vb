@@ -1,5 +1,9 @@
 Public Class Form3
 
+    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        CheckBox1.Checked = My.Settings.Donate = 1
+    End Sub
+
     Private Sub cmdclose_Click(sender As Object, e As EventArgs) Handles cmdclose.Click
 
 
