@@ -49,6 +49,18 @@ Public Class SpokomatSoundTests
     End Sub
 
     <Fact>
+    Public Sub SquorxNipplesHaveTheShortOverspoke()
+        Dim free = Function(nipple As String)
+                       Pick(f.cmbleftnipple, nipple)
+                       Pick(f.cmbrightnipple, nipple)
+                       CalcWheel()
+                       Return f.txtleftspokefreelength.Text & "/" & f.txtrightspokefreelength.Text
+                   End Function
+        ' Both have a -1 length correction and a 10,5 mm overspoke.
+        Assert.Equal(free("DT Prolock Hex"), free("DT Squorx 15mm"))
+    End Sub
+
+    <Fact>
     Public Sub PlaySendsAToneOfTheShownPitchOnlyInRange()
         Dim log = Environment.GetEnvironmentVariable("STUB_MCI")
         File.Delete(log)

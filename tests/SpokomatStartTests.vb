@@ -103,6 +103,18 @@ Public Class SpokomatStartTests
     End Sub
 
     <Fact>
+    Public Sub HubAfterAStraightPullHubShowsItsOwnValues()
+        Pick(f.cmbhubvrhr, "HR")
+        Pick(f.cmbhubmodel, "DT Swiss 240 Straightpull HR")
+        Assert.True(f.chkspokestraightpull.Checked)
+        Assert.Equal("2,5", f.cmbleftlace.Text)
+        Pick(f.cmbhubmodel, "Shimano FH-5800")
+        Assert.False(f.chkspokestraightpull.Checked)
+        Assert.Equal("2,6", f.txtlefthubhole.Text)
+        Assert.Equal(0.1D, f.numleftflangeext.Value)
+    End Sub
+
+    <Fact>
     Public Sub SpokeModelFillsBothSidesWhenCentral()
         Pick(f.ComboBox1, "Sapim CX-Ray")
         Assert.Equal("170000", f.txtleftspokeemod.Text)

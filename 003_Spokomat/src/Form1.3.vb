@@ -417,9 +417,9 @@ Partial Public Class Form1
     Private Sub cmbleftnipple_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbleftnipple.SelectedIndexChanged
 
         txtresleftnipplelength.ReadOnly = True
-        ' The "Sqorx" and "DS" tests must come before the plain length tests, because names such
+        ' The "Squorx" and "DS" tests must come before the plain length tests, because names such
         ' as "Sapim DS 14mm" also contain "14mm".
-        If cmbleftnipple.Text.Contains("Sqorx") Then
+        If cmbleftnipple.Text.Contains("Squorx") Then
             leftnippleoverspoke = 10.5
         ElseIf cmbleftnipple.Text.Contains("DS 14mm") Then
             leftnippleoverspoke = 8.5
@@ -476,7 +476,7 @@ Partial Public Class Form1
     Private Sub cmbrightnippl_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbrightnipple.SelectedIndexChanged
 
         txtresrightnipplelength.ReadOnly = True
-        If cmbrightnipple.Text.Contains("Sqorx") Then
+        If cmbrightnipple.Text.Contains("Squorx") Then
             rightnippleoverspoke = 10.5
         ElseIf cmbrightnipple.Text.Contains("DS 14mm") Then
             rightnippleoverspoke = 8.5

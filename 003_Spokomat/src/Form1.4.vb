@@ -143,7 +143,9 @@ Partial Public Class Form1
         If cmbhubvrhr.Text <> "" Then
 
             ' These defaults apply before the record is read, so fields the record doesn't set
-            ' never keep the previous hub's values.
+            ' never keep the previous hub's values. Straight-pull is cleared first so its defaults
+            ' come before them.
+            chkspokestraightpull.Checked = False
             chkflange1.Checked = False
             chkflange2.Checked = True
             chkhubcustom.Checked = False
