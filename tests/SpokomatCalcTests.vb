@@ -53,6 +53,17 @@ Public Class SpokomatCalcTests
     End Sub
 
     <Fact>
+    Public Sub CentralSpokingGivesTheRightSideTheLeftCross()
+        RealWheel()
+        f.cmbrightlace.Text = ""
+        f.cmbleftlace.Text = "2"
+        Assert.Equal("", Calc())
+        Assert.Equal("2", f.cmbrightlace.Text)
+        Assert.Equal(45, CDbl(f.txtresrightspokeangle.Text), 1)
+        Assert.NotEqual("", f.txtresrightspoke1.Text)
+    End Sub
+
+    <Fact>
     Public Sub StraightPullUsesHubCorrectionAndNoHole()
         RealWheel()
         Calc()
@@ -90,8 +101,12 @@ Public Class SpokomatCalcTests
         Assert.Contains("# Kreuzung", status)
         f.txtrimerd.Text = "600"
         f.cmbleftlace.Text = "3"
+        Pick(f.cmbleftspokecount, "12")
         f.txtrightspoketension.Text = ""
-        Assert.Contains("# Speichenspannung rechts fehlt", Calc())
+        ' The status bar shows only 127 characters, so the missing list comes before the warnings.
+        status = Calc()
+        Assert.StartsWith("Bitte alle notwendigen Parameter eingeben! Es fehlen: # Speichenspannung rechts fehlt", status)
+        Assert.Contains("Tangentialer Winkel der linken Speichen höher als 90Grad!", status)
         Assert.NotEqual("", f.txtresleftspoke1.Text)
     End Sub
 
@@ -136,12 +151,16 @@ Public Class SpokomatCalcTests
     <Fact>
     Public Sub TyrePressureLowersTensionAndLengthensElongation()
         RealWheel()
-        f.numairpressure.Value = 3
-        f.cmbtirewidth.Text = "40"
+        Pick(f.cmbleftspokecount, "18")
+        f.numairpressure.Value = 7.93D
+        f.cmbtirewidth.Text = "25"
         Calc()
+        ' A measured wheel of 36 spokes lost about 68 N a spoke with a 25 mm tyre at 115 psi.
         Dim reduce = CDbl(f.txtrightairreduce.Text)
-        Assert.Equal(Math.Round(0.3 * 40 * Math.PI * 600 / 32), reduce)
+        Assert.Equal(68, reduce)
         Assert.Equal(1200 + reduce, CDbl(f.txtrightspoketensionwotire.Text))
+        Dim hoop = 0.793 * Math.PI * 12.5 ^ 2
+        Assert.Equal(Math.Round((18 * CDbl(f.txtleftspoketension.Text) + 18 * 1200) / (2 * Math.PI) + hoop), CDbl(f.txtrimcompression.Text), 0)
         Dim without = CDbl(f.txtresrightspokeelongate.Text)
         f.chktirepress.Checked = True
         Assert.Contains("# Vorspannung gilt für aufgepumpten Reifen", Calc())

@@ -66,6 +66,7 @@ Public Class SpokomatSetupTests
         f.cmdreset.PerformClick()
         Assert.Equal("", f.txtresleftspoke1.Text)
         Assert.Equal("", f.txtresrightspoke3.Text)
+        Assert.Equal("0", f.txtleftspoketension.Text)
         Assert.Equal("", f.txtleftspokearea.Text)
         Assert.Equal("", f.txtrimerd.Text)
         Assert.Equal("", f.cmbrimtype.Text)

@@ -121,6 +121,7 @@ Partial Public Class Form1
         End While
         Label193.Text = ""
         Label194.Text = ""
+        txtleftspoketension.Text = "0"
         warnmessage = ""
         StatusBar1.Text = ""
     End Sub

@@ -98,6 +98,8 @@ Partial Public Class Form1
             wr = Num(txtrightwr2.Text)
         End If
         Dim holel = Num(txtlefthubhole.Text), holer = Num(txtrighthubhole.Text)
+        ' Central spoking: the right side takes the left cross, as it takes the count; a straight-pull hub keeps both crosses of its record.
+        If chkspokecentral.Checked And Not straight Then cmbrightlace.Text = cmbleftlace.Text
         Dim lacel = Num(cmbleftlace.Text), lacer = Num(cmbrightlace.Text)
         Dim nl = Num(cmbleftspokecount.Text), nr = Num(cmbrightspokecount.Text)
         Dim rimholes = Num(cmbrimhole2.Text)
@@ -190,7 +192,7 @@ Partial Public Class Form1
         If areal <= 0 Then missing &= warnmissleftspokearea
         If arear <= 0 Then missing &= warnmissrightspokearea
         If missing <> "" Then
-            StatusBar1.Text = warnmessage & warnpreheader & missing
+            StatusBar1.Text = warnpreheader & missing & warnmessage
             Return
         End If
         Dim tl = nr * tr * right.W * left.length / (nl * left.W * right.length)
@@ -218,12 +220,12 @@ Partial Public Class Form1
         txtstressspokenewton2.Text = Math.Round(load, 0)
         If tl + load > maxl Then warnmessage &= warnmaxlefttensiondrive
         If tr + load > maxr Then warnmessage &= warnmaxrighttensiondrive
-        rimcompression = (nl * tl + nr * tr) / (2 * Math.PI)
+        ' Tyre: the casing squeezes the rim with its hoop force H = p·π·(w/2)², p in N/mm², which takes 2π·H/n from each spoke; tubeless, the air pushes back on a bed of half that width.
+        Dim hoop = CDbl(numairpressure.Value) * 0.1 * Math.PI * (Num(cmbtirewidth.Text) / 2) ^ 2 * If(chktubeless.Checked, 0.5, 1)
+        airpressure = 2 * Math.PI * hoop / (nl + nr)
+        rimcompression = (nl * tl + nr * tr) / (2 * Math.PI) + hoop
         txtrimcompression.Text = Math.Round(rimcompression, 0)
         If rimcompression > 6500 Then warnmessage &= warnrimtension
-
-        ' Tyre: the casing pulls the rim inward with p times the tyre width per mm; tubeless, the air pushes back on a bed of half that width.
-        airpressure = CDbl(numairpressure.Value) * 0.1 * Num(cmbtirewidth.Text) * If(chktubeless.Checked, 0.5, 1) * Math.PI * erd / (nl + nr)
         txtleftairreduce.Text = Math.Round(airpressure, 0)
         txtrightairreduce.Text = Math.Round(airpressure, 0)
         txtleftspoketensionwtire.Text = Math.Round(tl, 0)
