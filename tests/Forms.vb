@@ -50,6 +50,14 @@ End Module
 
 ''' <summary>003: its Form1 as the program starts it, under de-DE, and a way to pick list items.</summary>
 Module Spokomat3
+    ''' <summary>
+    ''' The update notice is owned by the last Form1 started. When the test domain unloads, Mono finalizes
+    ''' the forms in no set order and an owner link then breaks a form's layout, so the links are cut first.
+    ''' </summary>
+    Sub New()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Application.OpenForms.Cast(Of Form)().ToList().ForEach(Sub(o) o.Owner = Nothing)
+    End Sub
+
     Function Start() As Spokomat.Form1
         Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
         Dim f As New Spokomat.Form1

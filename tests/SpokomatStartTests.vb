@@ -13,6 +13,7 @@ Public Class SpokomatStartTests
         Assert.True(f.AdvancedModeToolStripMenuItem.Checked)
         Assert.Equal("Längung", f.TabControl1.TabPages(4).Text)
         Assert.True(f.DeutschToolStripMenuItem.Checked)
+        Assert.Same(f, Spokomat.My.MyProject.Forms.Dialog3.Owner)
     End Sub
 
     <Fact>
@@ -57,6 +58,7 @@ Public Class SpokomatStartTests
             Dim restarted = Start()
             Assert.Equal("Help", restarted.TestToolStripMenuItem2.Text)
             Assert.False(restarted.AdvancedModeToolStripMenuItem.Checked)
+            Assert.Equal("", restarted.TabControl1.TabPages(3).Text)
             Assert.False(restarted.PopupInstallerToolStripMenuItem.Checked)
             Assert.True(Spokomat.My.MyProject.Forms.Form3.CheckBox1.Checked)
         Finally

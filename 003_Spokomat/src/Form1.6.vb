@@ -21,11 +21,7 @@ Partial Public Class Form1
         Next
 
         AdvancedModeToolStripMenuItem.Checked = My.Settings.Advanced = 1
-        If My.Settings.Advanced = 1 Then
-            Advanced()
-        Else
-            basic()
-        End If
+        If My.Settings.Advanced = 1 Then Advanced()
         AutomatischeUpdatesToolStripMenuItem.Checked = My.Settings.AutoUpdate = 1
         PopupInstallerToolStripMenuItem.Checked = My.Settings.AutoInstallPopup = 1
         If My.Settings.English = 1 Then
@@ -33,6 +29,7 @@ Partial Public Class Form1
         Else
             Langde()
         End If
+        If My.Settings.Advanced <> 1 Then basic()
         laceleftbuffer = 99
         lacerightbuffer = 99
         startsetup = SetupValues()
@@ -41,7 +38,7 @@ Partial Public Class Form1
         If My.Settings.AutoUpdate = 1 Then
             Web_Update.Main()
             If Updatecheck = "yes" And My.Settings.AutoInstallPopup = 1 Then
-                Dialog3.Show()
+                Dialog3.Show(Me)
                 Dialog3.lblversioninfo.Text = Versioninfo
             End If
         End If
