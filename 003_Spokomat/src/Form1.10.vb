@@ -30,7 +30,7 @@ Partial Public Class Form1
             txtleftfreepitch, txtrightfreepitch}
     End Function
 
-    ''' <summary>Every setup setupinput as text: check boxes 1 or 0, numbers of the NumericUpDowns with a decimal point.</summary>
+    ''' <summary>Every setup input as text: check boxes 1 or 0, numbers of the NumericUpDowns with a decimal point.</summary>
     Private Function SetupValues() As Dictionary(Of String, String)
         Dim values As New Dictionary(Of String, String)
         For Each setupinput In SetupControls()
@@ -108,7 +108,7 @@ Partial Public Class Form1
         End Using
     End Sub
 
-    ''' <summary>Every setupinput back to its value at start; the results and the status bar empty.</summary>
+    ''' <summary>Every setup input back to its value at start; the results and the status bar empty.</summary>
     Private Sub cmdreset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdreset.Click, ResetToolStripMenuItem.Click
         RestoreSetup(startsetup)
         Dim inputs = SetupControls()
