@@ -30,4 +30,15 @@ Public Class RimMomentTests
         Find(f, "txtrimheight").Text = "0"
         Assert.Equal("", Calc().Text)
     End Sub
+
+    <Fact>
+    Public Sub LetterOrRimWiderThanTyreIsReported()
+        Find(f, "txtair").Text = "x"
+        Assert.Equal("", Calc().Text)
+        Assert.Equal("Bitte nur Zahlen eingeben", Find(f, "StatusBar1").Text)
+        Find(f, "txtair").Text = "3,5"
+        Find(f, "txtrimin").Text = "60"
+        Assert.Equal("", Calc().Text)
+        Assert.Equal("Felge Innenbreite größer als Reifenbreite", Find(f, "StatusBar1").Text)
+    End Sub
 End Class
