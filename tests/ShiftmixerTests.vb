@@ -21,6 +21,12 @@ Public Class ShiftmixerTests
         Assert.StartsWith("Innerhalb der Toleranzen", Find(f, "txtresult2").Text)
         Assert.NotNull(Find(f, "PictureBox1").Image)
         Assert.Contains("Funktion OK", ClickForMessage(Find(f, "Button1")))
+        Pick("cmbderail2", "DuraAce style x1.1")
+        Assert.Equal(Color.Red, Find(f, "txtshiftdiffcomplete").ForeColor)
+        Pick("cmbderail", "Campa 10x")
+        Assert.Equal("", Find(f, "txtderail2").Text)
+        Assert.Equal("", Find(f, "txtshiftdiffcomplete").Text)
+        Assert.Equal("", Find(f, "txtresult2").Text)
     End Sub
 
     <Fact>
@@ -42,6 +48,7 @@ Public Class ShiftmixerTests
         Pick("cmbderail", "Campa 10x")
         Pick("cmbderail2", "Shift cable opposite side x1.3")
         Assert.Equal("1,95", Find(f, "txtderail2").Text)
+        Assert.Equal(3, Find(f, "cmbderail2").SelectedIndex)
         Assert.NotNull(Find(f, "PictureBox1").Image)
     End Sub
 End Class

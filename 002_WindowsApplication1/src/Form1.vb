@@ -85,7 +85,7 @@ Public Class Form1
             Case "Shimano 8x", "Sram 8x", "Sachs 1998+ 8x"
                 txtsprocket.Text = 4.8
                 txtsprocketwidth.Text = 1.8
-                txtspacerwidth.Text = 3.1
+                txtspacerwidth.Text = 3
                 txtsprockettotalwidth.Text = CDbl(txtsprocket.Text) * 7
                 txtsprockettotalwidth2.Text = (CDbl(txtsprocketwidth.Text) * 8) + (CDbl(txtspacerwidth.Text) * 7)
             Case "Shimano 9x"
@@ -131,7 +131,7 @@ Public Class Form1
                 txtsprocketwidth.Text = ""
                 txtspacerwidth.Text = ""
                 txtsprockettotalwidth.Text = ""
-                txtsprockettotalwidth.Text = ""
+                txtsprockettotalwidth2.Text = ""
         End Select
     End Sub
     ''' <summary>
@@ -239,7 +239,7 @@ Public Class Form1
     ''' The "xN" in an option name is the factor applied in cmbderail2_SelectedIndexChanged. The
     ''' calculation reads only txtderail2, so txtderail is for display.
     ''' </summary>
-    Public Sub derailcalc() Handles cmbderail.SelectedIndexChanged, cmbderail2.SelectedIndexChanged
+    Public Sub derailcalc() Handles cmbderail.SelectedIndexChanged
         Select Case cmbderail.Text
             Case "Sram 1:1 MTB old"
                 txtderail.Text = 1.1
@@ -257,7 +257,7 @@ Public Class Form1
                 cmbderail2.Items.Add("Shift cable through bolt x1.15")
                 cmbderail2.Items.Add("Shift cable opposite side x1.3")
             Case "Campa 2001+ 9x", "Campa 10x", "Campa 11x"
-                txtderail.Text = 1.55
+                txtderail.Text = 1.5
                 cmbderail2.Items.Clear()
                 cmbderail2.Items.Add("Standard")
                 cmbderail2.Items.Add("HubBub x0.95")
@@ -548,6 +548,8 @@ Public Class Form1
                     ' minus the whole cassette range and falls in the red band.
                     txtshiftdistancecomplete.Text = CInt(0)
             End Select
+        Else
+            txtshiftdistancecomplete.Text = ""
         End If
 
         ' Overall mismatch, not rounded, unlike the per-step value. With the example above against
@@ -594,6 +596,9 @@ Public Class Form1
             Else
                 txtresult2.Text = "Funktion OK"
             End If
+        Else
+            txtshiftdiffcomplete.Text = ""
+            txtresult2.Text = ""
         End If
     End Sub
     ''' <summary>
