@@ -48,10 +48,15 @@ Public Class SpokomatToolsTests
         f.QuickSpokeCalcToolStripMenuItem.PerformClick()
         Spokomat.My.MyProject.Forms.Form2.cmdcalc.PerformClick()
         Assert.Equal(262.3, CDbl(Spokomat.My.MyProject.Forms.Form2.txtresspokelength.Text), 1)
+        Spokomat.My.MyProject.Forms.Form2.txtlace.Text = "x"
+        Spokomat.My.MyProject.Forms.Form2.cmdcalc.PerformClick()
         f.PairedSpokingToolToolStripMenuItem.PerformClick()
         Assert.True(Spokomat.My.MyProject.Forms.Form4.Visible)
         Spokomat.My.MyProject.Forms.Form4.btnpaircalc.PerformClick()
         Assert.Equal("15,12", Spokomat.My.MyProject.Forms.Form4.txthubangle.Text)
+        Assert.Equal("2,29", Spokomat.My.MyProject.Forms.Form4.txtpairresult.Text)
+        Spokomat.My.MyProject.Forms.Form4.txtpairspokes.Text = ""
+        Spokomat.My.MyProject.Forms.Form4.btnpaircalc.PerformClick()
         Assert.Equal("2,29", Spokomat.My.MyProject.Forms.Form4.txtpairresult.Text)
     End Sub
 

@@ -194,16 +194,16 @@ Partial Public Class Form1
         ' The list is cleared before adding, so switching language repeatedly does not duplicate
         ' entries. Adding Aluminium then Messing fixes them at indices 0 and 1. Anything reading
         ' SelectedIndex depends on that order.
-        cmbleftnipplemat.Text = "Messing"
         cmbleftnipplemat.Items.Clear()
         cmbleftnipplemat.Items.Add("Aluminium")
         cmbleftnipplemat.Items.Add("Messing")
+        cmbleftnipplemat.Text = "Messing"
         ' The right-hand list is rebuilt the same way and in the same order as the left one, so
         ' equal indices mean the same material on both sides.
-        cmbrightnipplemat.Text = "Messing"
         cmbrightnipplemat.Items.Clear()
         cmbrightnipplemat.Items.Add("Aluminium")
         cmbrightnipplemat.Items.Add("Messing")
+        cmbrightnipplemat.Text = "Messing"
         ' The sign convention (positive shortens, negative lengthens) is stated again in Label199.
         ' Both texts must stay in agreement.
         ToolTip1.SetToolTip(Label14, "Positive Werte stehen für eine Verkürzung, negative für eine Verlängerung.")
@@ -475,14 +475,14 @@ Partial Public Class Form1
         lblnipplevendor.Text = "Nipple *"
         lblnipplemat.Text = "Material ***"
         lblnippleshims.Text = "Nipple washer thickness"
-        cmbleftnipplemat.Text = "Brass"
         cmbleftnipplemat.Items.Clear()
         cmbleftnipplemat.Items.Add("Aluminium")
         cmbleftnipplemat.Items.Add("Brass")
-        cmbrightnipplemat.Text = "Brass"
+        cmbleftnipplemat.Text = "Brass"
         cmbrightnipplemat.Items.Clear()
         cmbrightnipplemat.Items.Add("Aluminium")
         cmbrightnipplemat.Items.Add("Brass")
+        cmbrightnipplemat.Text = "Brass"
         ToolTip1.SetToolTip(Label14, "Positive values stand for a shortening, negative for a lengthening.")
         ToolTip1.SetToolTip(lblnipplevendor, "Only choose special nipples such as Sapim DS, DT Squorx if the ERD was measured with standard nipples!")
         ToolTip1.SetToolTip(lblnipplemat, "Alu nipples can only be tightened to a limited degree and are more sensitive to corrosion." + Environment.NewLine + "Used for the weight calculation.")

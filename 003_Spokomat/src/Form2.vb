@@ -6,7 +6,8 @@ Public Class Form2
     End Sub
 
     Private Sub cmdcalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdcalc.Click
-        If txtlace.Text > "0" And txtspokecount.Text > "0" And txterd.Text > "0" And txttk.Text > "0" And txtwlwr.Text > "0" And txthubhole.Text > "0" Then
+        If Not (IsNumeric(txtlace.Text) And IsNumeric(txtspokecount.Text) And IsNumeric(txterd.Text) And IsNumeric(txttk.Text) And IsNumeric(txtwlwr.Text) And IsNumeric(txthubhole.Text)) Then Exit Sub
+        If CDbl(txtlace.Text) > 0 And CDbl(txtspokecount.Text) > 0 And CDbl(txterd.Text) > 0 And CDbl(txttk.Text) > 0 And CDbl(txtwlwr.Text) > 0 And CDbl(txthubhole.Text) > 0 Then
 
             ' With the defaults the angle is 2π·3/16 (67.5°), giving about 263.5 minus half the
             ' 2,5 hole, so 262.3 mm.

@@ -3,6 +3,7 @@ Public Class Form4
     Dim hubangle As Double
 
     Private Sub btn_paircalc_Click(sender As Object, e As EventArgs) Handles btnpaircalc.Click
+        If Not (IsNumeric(txtpairspokes.Text) And IsNumeric(txthubdistance.Text) And IsNumeric(txthubpcd.Text) And IsNumeric(txtpairlacing.Text)) Then Exit Sub
         spokedeg = 360 / txtpairspokes.Text
         ' Chord angle between neighbouring holes: 5 mm on 38 mm PCD gives about 15.12°.
         txthubangle.Text = Math.Round(2 * Math.Asin(txthubdistance.Text / txthubpcd.Text) * (180 / Math.PI), 2)
