@@ -50,6 +50,7 @@ Public Class SpokomatToolsTests
         Assert.Equal(262.3, CDbl(Spokomat.My.MyProject.Forms.Form2.txtresspokelength.Text), 1)
         Spokomat.My.MyProject.Forms.Form2.txtlace.Text = "x"
         Spokomat.My.MyProject.Forms.Form2.cmdcalc.PerformClick()
+        Assert.Equal(262.3, CDbl(Spokomat.My.MyProject.Forms.Form2.txtresspokelength.Text), 1)
         f.PairedSpokingToolToolStripMenuItem.PerformClick()
         Assert.True(Spokomat.My.MyProject.Forms.Form4.Visible)
         Spokomat.My.MyProject.Forms.Form4.btnpaircalc.PerformClick()
