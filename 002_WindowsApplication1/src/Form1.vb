@@ -6,7 +6,7 @@
 ''' </summary>
 Public Class Form1
 
-    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
     ''' <summary>
@@ -405,7 +405,7 @@ Public Class Form1
     ''' <summary>
     ''' Average cable pull per click in mm. Names match those in cmbderail where they exist, but
     ''' each list is looked up on its own. A new model has to be added here, to the derailleur
-    ''' tables and to the step count table in txtshiftdistance_SelectedIndexChanged.
+    ''' tables and to the step count table in shiftcalc.
     ''' </summary>
     Private Sub cmbshifter_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbshifter.SelectedIndexChanged
         Select Case cmbshifter.Text
@@ -462,7 +462,7 @@ Public Class Form1
     ''' nested run reads the same inputs and writes the same texts, which raises no further change,
     ''' so the nesting ends after one level.
     ''' </summary>
-    Private Sub txtshiftdistance_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtshifter.TextChanged, cmbshifter.TextChanged, txtderail2.TextChanged, cmbderail.TextChanged, cmbderail2.TextChanged, txtsprocket.TextChanged, cmbsprocket.TextChanged, txtshiftdistancecomplete.TextChanged, txtsprockettotalwidth.TextChanged
+    Private Sub shiftcalc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtshifter.TextChanged, cmbshifter.TextChanged, txtderail2.TextChanged, cmbderail.TextChanged, cmbderail2.TextChanged, txtsprocket.TextChanged, cmbsprocket.TextChanged, txtshiftdistancecomplete.TextChanged, txtsprockettotalwidth.TextChanged
         If ((txtshifter.Text <> "") And (txtderail2.Text <> "")) Then
             txtshiftdistance.Text = CDbl(txtshifter.Text) * CDbl(txtderail2.Text)
         Else
@@ -546,7 +546,7 @@ Public Class Form1
                 Case Else
                     ' An unlisted shifter gives a total of 0, so the overall mismatch becomes
                     ' minus the whole cassette range and falls in the red band.
-                    txtshiftdistancecomplete.Text = CInt(0)
+                    txtshiftdistancecomplete.Text = 0
             End Select
         Else
             txtshiftdistancecomplete.Text = ""
