@@ -56,7 +56,7 @@ Public Class SpokomatStartTests
             Assert.Equal(url, settings.UpdateUrl)
 
             Dim restarted = Start()
-            Assert.Equal("Help", restarted.TestToolStripMenuItem2.Text)
+            Assert.Equal("Help", restarted.HelpToolStripMenuItem.Text)
             Assert.False(restarted.AdvancedModeToolStripMenuItem.Checked)
             Assert.Equal("", restarted.TabControl1.TabPages(3).Text)
             Assert.False(restarted.PopupInstallerToolStripMenuItem.Checked)

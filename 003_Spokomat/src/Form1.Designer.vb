@@ -10,7 +10,7 @@ Partial Class Form1
         Me.components = New System.ComponentModel.Container()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.TestToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ActionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CalcToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LoadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ResetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -28,7 +28,7 @@ Partial Class Form1
         Me.NabeOffsetConvertToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PairedSpokingToolToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuickSpokeCalcToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TestToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReadmeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SpendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -532,7 +532,7 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TestToolStripMenuItem, Me.SetupToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.TestToolStripMenuItem2})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ActionToolStripMenuItem, Me.SetupToolStripMenuItem, Me.ToolsToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.Professional
@@ -540,12 +540,12 @@ Partial Class Form1
         Me.MenuStrip1.TabIndex = 160
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'TestToolStripMenuItem
+        'ActionToolStripMenuItem
         '
-        Me.TestToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CalcToolStripMenuItem, Me.LoadToolStripMenuItem, Me.ResetToolStripMenuItem, Me.SaveToolStripMenuItem})
-        Me.TestToolStripMenuItem.Name = "TestToolStripMenuItem"
-        Me.TestToolStripMenuItem.Size = New System.Drawing.Size(66, 24)
-        Me.TestToolStripMenuItem.Text = "Action"
+        Me.ActionToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CalcToolStripMenuItem, Me.LoadToolStripMenuItem, Me.ResetToolStripMenuItem, Me.SaveToolStripMenuItem})
+        Me.ActionToolStripMenuItem.Name = "ActionToolStripMenuItem"
+        Me.ActionToolStripMenuItem.Size = New System.Drawing.Size(66, 24)
+        Me.ActionToolStripMenuItem.Text = "Action"
         '
         'CalcToolStripMenuItem
         '
@@ -662,12 +662,12 @@ Partial Class Form1
         Me.QuickSpokeCalcToolStripMenuItem.Size = New System.Drawing.Size(227, 26)
         Me.QuickSpokeCalcToolStripMenuItem.Text = "Quick Spoke Calc"
         '
-        'TestToolStripMenuItem2
+        'HelpToolStripMenuItem
         '
-        Me.TestToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.ReadmeToolStripMenuItem, Me.SpendenToolStripMenuItem, Me.UpdateToolStripMenuItem})
-        Me.TestToolStripMenuItem2.Name = "TestToolStripMenuItem2"
-        Me.TestToolStripMenuItem2.Size = New System.Drawing.Size(55, 24)
-        Me.TestToolStripMenuItem2.Text = "Hilfe"
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.ReadmeToolStripMenuItem, Me.SpendenToolStripMenuItem, Me.UpdateToolStripMenuItem})
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(55, 24)
+        Me.HelpToolStripMenuItem.Text = "Hilfe"
         '
         'AboutToolStripMenuItem
         '

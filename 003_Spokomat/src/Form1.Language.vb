@@ -13,7 +13,7 @@ Partial Public Class Form1
         ' state was.
         DeutschToolStripMenuItem.Checked = True
         EnglishToolStripMenuItem.Checked = False
-        TestToolStripMenuItem2.Text = "Hilfe"
+        HelpToolStripMenuItem.Text = "Hilfe"
         LanguageToolStripMenuItem.Text = "Sprache"
         DeutschToolStripMenuItem.Text = "Deutsch"
         EnglishToolStripMenuItem.Text = "Englisch"
@@ -332,7 +332,7 @@ Partial Public Class Form1
     Private Sub Langen()
         DeutschToolStripMenuItem.Checked = False
         EnglishToolStripMenuItem.Checked = True
-        TestToolStripMenuItem2.Text = "Help"
+        HelpToolStripMenuItem.Text = "Help"
         LanguageToolStripMenuItem.Text = "Language"
         DeutschToolStripMenuItem.Text = "German"
         EnglishToolStripMenuItem.Text = "English"

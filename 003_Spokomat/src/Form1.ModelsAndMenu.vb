@@ -6,24 +6,24 @@ Partial Public Class Form1
         If chkspokecentral.CheckState = CheckState.Checked Then
             ComboBox2.Text = ComboBox1.Text
         End If
-        Dim lefspoke As structSpoke
-        lefspoke = Spokes(ComboBox1.Text)
-        txtleftspokeemod.Text = lefspoke.emod.ToString
-        If lefspoke.Thickends = False Then
+        Dim leftspoke As structSpoke
+        leftspoke = Spokes(ComboBox1.Text)
+        txtleftspokeemod.Text = leftspoke.emod.ToString
+        If leftspoke.Thickends = False Then
             ' Assigning 0 to Checked converts to False.
             chkleftspokethickends.Checked = 0
         Else
             chkleftspokethickends.Checked = True
         End If
-        txtleftspokeheadlength.Text = lefspoke.headlength.ToString
-        txtleftspokeendlength.Text = lefspoke.endlength.ToString
-        txtleftspokeheadsquare.Text = lefspoke.headsquare.ToString
-        txtleftspokeendsquare.Text = lefspoke.endsquare.ToString
-        txtleftspokemidsquare.Text = lefspoke.midsquare.ToString
-        txtleftspokewidth.Text = lefspoke.middlewith.ToString
-        txtleftspokethick.Text = lefspoke.middlethick.ToString
-        txtleftspokeweight.Text = lefspoke.weight.ToString
-        txtleftspokevendortension.Text = lefspoke.vendortension.ToString
+        txtleftspokeheadlength.Text = leftspoke.headlength.ToString
+        txtleftspokeendlength.Text = leftspoke.endlength.ToString
+        txtleftspokeheadsquare.Text = leftspoke.headsquare.ToString
+        txtleftspokeendsquare.Text = leftspoke.endsquare.ToString
+        txtleftspokemidsquare.Text = leftspoke.midsquare.ToString
+        txtleftspokewidth.Text = leftspoke.middlewith.ToString
+        txtleftspokethick.Text = leftspoke.middlethick.ToString
+        txtleftspokeweight.Text = leftspoke.weight.ToString
+        txtleftspokevendortension.Text = leftspoke.vendortension.ToString
         ' Elastic limit is a share of the vendor tension, e.g. 1200 gives 1020 for DT (0.85) and
         ' 840 for Sapim (0.7). "DT" is tested first, so a name containing both gets 0.85. For any
         ' other maker the field keeps its previous value.
@@ -32,33 +32,33 @@ Partial Public Class Form1
         ElseIf ComboBox1.Text.Contains("Sapim") Then
             txtleftelastspoke.Text = Math.Round(CDbl(txtleftspokevendortension.Text) * 0.7, 2)
         End If
-        chkleftspokeblade.Checked = lefspoke.bladed
+        chkleftspokeblade.Checked = leftspoke.bladed
     End Sub
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
-        Dim rigspoke As structSpoke
-        rigspoke = Spokes(ComboBox2.Text)
-        txtrightspokeemod.Text = rigspoke.emod.ToString
-        If rigspoke.Thickends = False Then
+        Dim rightspoke As structSpoke
+        rightspoke = Spokes(ComboBox2.Text)
+        txtrightspokeemod.Text = rightspoke.emod.ToString
+        If rightspoke.Thickends = False Then
             chkrightspokethickends.Checked = 0
         Else
             chkrightspokethickends.Checked = True
         End If
-        txtrightspokeheadlength.Text = rigspoke.headlength.ToString
-        txtrightspokeendlength.Text = rigspoke.endlength.ToString
-        txtrightspokeheadsquare.Text = rigspoke.headsquare.ToString
-        txtrightspokeendsquare.Text = rigspoke.endsquare.ToString
-        txtrightspokemidsquare.Text = rigspoke.midsquare.ToString
-        txtrightspokewidth.Text = rigspoke.middlewith.ToString
-        txtrightspokethick.Text = rigspoke.middlethick.ToString
-        txtrightspokeweight.Text = rigspoke.weight.ToString
-        txtrightspokevendortension.Text = rigspoke.vendortension.ToString
+        txtrightspokeheadlength.Text = rightspoke.headlength.ToString
+        txtrightspokeendlength.Text = rightspoke.endlength.ToString
+        txtrightspokeheadsquare.Text = rightspoke.headsquare.ToString
+        txtrightspokeendsquare.Text = rightspoke.endsquare.ToString
+        txtrightspokemidsquare.Text = rightspoke.midsquare.ToString
+        txtrightspokewidth.Text = rightspoke.middlewith.ToString
+        txtrightspokethick.Text = rightspoke.middlethick.ToString
+        txtrightspokeweight.Text = rightspoke.weight.ToString
+        txtrightspokevendortension.Text = rightspoke.vendortension.ToString
         If ComboBox2.Text.Contains("DT") Then
             txtrightelastspoke.Text = Math.Round(CDbl(txtrightspokevendortension.Text) * 0.85, 2)
         ElseIf ComboBox2.Text.Contains("Sapim") Then
             txtrightelastspoke.Text = Math.Round(CDbl(txtrightspokevendortension.Text) * 0.7, 2)
         End If
-        chkrightspokeblade.Checked = rigspoke.bladed
+        chkrightspokeblade.Checked = rightspoke.bladed
     End Sub
 
     Private Sub cmbrimmodel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbrimmodel.SelectedIndexChanged

@@ -473,7 +473,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same mapping as the left nipple handler; the two lists must be kept identical.
     ''' </summary>
-    Private Sub cmbrightnippl_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbrightnipple.SelectedIndexChanged
+    Private Sub cmbrightnipple_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbrightnipple.SelectedIndexChanged
 
         txtresrightnipplelength.ReadOnly = True
         If cmbrightnipple.Text.Contains("Squorx") Then

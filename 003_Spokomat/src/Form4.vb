@@ -2,7 +2,7 @@ Public Class Form4
     Dim spokedeg As Double
     Dim hubangle As Double
 
-    Private Sub btn_paircalc_Click(sender As Object, e As EventArgs) Handles btnpaircalc.Click
+    Private Sub btnpaircalc_Click(sender As Object, e As EventArgs) Handles btnpaircalc.Click
         If Not (IsNumeric(txtpairspokes.Text) And IsNumeric(txthubdistance.Text) And IsNumeric(txthubpcd.Text) And IsNumeric(txtpairlacing.Text)) Then Exit Sub
         spokedeg = 360 / txtpairspokes.Text
         ' Chord angle between neighbouring holes: 5 mm on 38 mm PCD gives about 15.12°.
