@@ -10,8 +10,7 @@ Partial Public Class Form1
         leftspoke = Spokes(ComboBox1.Text)
         txtleftspokeemod.Text = leftspoke.emod.ToString
         If leftspoke.Thickends = False Then
-            ' Assigning 0 to Checked converts to False.
-            chkleftspokethickends.Checked = 0
+            chkleftspokethickends.Checked = False
         Else
             chkleftspokethickends.Checked = True
         End If
@@ -40,7 +39,7 @@ Partial Public Class Form1
         rightspoke = Spokes(ComboBox2.Text)
         txtrightspokeemod.Text = rightspoke.emod.ToString
         If rightspoke.Thickends = False Then
-            chkrightspokethickends.Checked = 0
+            chkrightspokethickends.Checked = False
         Else
             chkrightspokethickends.Checked = True
         End If
@@ -97,7 +96,7 @@ Partial Public Class Form1
                 chk3mmerd.Checked = False
                 txterdaddcustom.Text = ""
             End If
-            txtrimcomment.Text = rim.Comment.ToString
+            txtrimcomment.Text = rim.Comment
             txtrimheight.Text = rim.Rimheight.ToString
         Else
             Dim rim As structRim
@@ -117,7 +116,7 @@ Partial Public Class Form1
                 chk3mmerd.Checked = False
                 txterdaddcustom.Text = ""
             End If
-            txtrimcomment.Text = rim.Comment.ToString
+            txtrimcomment.Text = rim.Comment
             txtrimheight.Text = rim.Rimheight.ToString
         End If
 
@@ -184,14 +183,14 @@ Partial Public Class Form1
                 txtlefthubhole.Text = hub.HoleL.ToString
                 txtrighthubhole.Text = hub.HoleR.ToString
                 txthubweight.Text = hub.Weight.ToString
-                txthubcomment.Text = hub.Comment.ToString
+                txthubcomment.Text = hub.Comment
                 chkspokestraightpull.Checked = hub.Straightpull
                 ' Lace is only taken from the hub record for straight-pull hubs whose value is not
                 ' 99; otherwise the current lace choice stays.
-                If CDbl(hub.LaceLeft.ToString) <> 99 AndAlso hub.Straightpull = True Then
+                If hub.LaceLeft <> 99 AndAlso hub.Straightpull = True Then
                     cmbleftlace.Text = hub.LaceLeft.ToString
                 End If
-                If CDbl(hub.LaceRight.ToString) <> 99 AndAlso hub.Straightpull = True Then
+                If hub.LaceRight <> 99 AndAlso hub.Straightpull = True Then
                     cmbrightlace.Text = hub.LaceRight.ToString
                 End If
                 txtlefthubcor.Text = hub.StraightCorrL.ToString
@@ -224,12 +223,12 @@ Partial Public Class Form1
                 txtlefthubhole.Text = hub.HoleL.ToString
                 txtrighthubhole.Text = hub.HoleR.ToString
                 txthubweight.Text = hub.Weight.ToString
-                txthubcomment.Text = hub.Comment.ToString
+                txthubcomment.Text = hub.Comment
                 chkspokestraightpull.Checked = hub.Straightpull
-                If CDbl(hub.LaceLeft.ToString) <> 99 AndAlso hub.Straightpull = True Then
+                If hub.LaceLeft <> 99 AndAlso hub.Straightpull = True Then
                     cmbleftlace.Text = hub.LaceLeft.ToString
                 End If
-                If CDbl(hub.LaceRight.ToString) <> 99 AndAlso hub.Straightpull = True Then
+                If hub.LaceRight <> 99 AndAlso hub.Straightpull = True Then
                     cmbrightlace.Text = hub.LaceRight.ToString
                 End If
                 txtlefthubcor.Text = hub.StraightCorrL.ToString

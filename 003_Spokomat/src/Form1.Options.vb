@@ -18,12 +18,12 @@ Partial Public Class Form1
                 If chkrightspokethickends.Checked Then
                     ' For thickened-end spokes the pitch is divided by 1.05 before squaring.
                     ' Dividing the free length by 1000 scales it to metres.
-                    txtrightkgpitch.Text = Math.Round(4 * ((CDbl(txtrightspokepitch.Text) / 1.05) ^ 2) * ((CDbl(txtrightfreepitch.Text) / 1000) ^ 2) * CDbl(rightkglineardensity) / 9.80665, 0)
+                    txtrightkgpitch.Text = Math.Round(4 * ((CDbl(txtrightspokepitch.Text) / 1.05) ^ 2) * ((CDbl(txtrightfreepitch.Text) / 1000) ^ 2) * rightkglineardensity / 9.80665, 0)
                 Else
                     ' Plain spokes scale the pitch by 1.02 instead. Example: pitch 400, free
                     ' length 300, density 0.0246 gives 4·408²·0.3²·0.0246 ≈ 1474 N, and 1474 /
                     ' 9.80665 ≈ 150.
-                    txtrightkgpitch.Text = Math.Round(4 * ((CDbl(txtrightspokepitch.Text) * 1.02) ^ 2) * ((CDbl(txtrightfreepitch.Text) / 1000) ^ 2) * CDbl(rightkglineardensity) / 9.80665, 0)
+                    txtrightkgpitch.Text = Math.Round(4 * ((CDbl(txtrightspokepitch.Text) * 1.02) ^ 2) * ((CDbl(txtrightfreepitch.Text) / 1000) ^ 2) * rightkglineardensity / 9.80665, 0)
                 End If
             Else
                 txtrightkgpitch.Text = 0
@@ -259,7 +259,7 @@ Partial Public Class Form1
             End If
         ElseIf chkerdaddcustom.CheckState = CheckState.Checked Then
             ' Only a non-empty addition is applied; an empty field leaves the ERD unchanged.
-            If txterdaddcustom.TextLength > Double.Parse("0") Then
+            If txterdaddcustom.TextLength > 0 Then
                 If txterdaddcustom.Text > "0" Then
                     If txtrimerd.Text > "0" Then
                         If erdcache > 0 Then
@@ -532,14 +532,12 @@ Partial Public Class Form1
 
     Private Sub cmbleftspokemodelpitch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbleftspokemodelpitch.SelectedIndexChanged
         ' Fills the pitch weight field from the Spokes entry for the selected model name.
-        Dim s As structSpoke = Spokes(cmbleftspokemodelpitch.Text)
-        Me.txtleftspokeweightpitch.Text = s.weight.ToString()
+        txtleftspokeweightpitch.Text = Spokes(cmbleftspokemodelpitch.Text).weight.ToString()
     End Sub
 
 
     Private Sub cmbrightspokemodelpitch_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbrightspokemodelpitch.SelectedIndexChanged
-        Dim s As structSpoke = Spokes(cmbrightspokemodelpitch.Text)
-        Me.txtrightspokeweightpitch.Text = s.weight.ToString()
+        txtrightspokeweightpitch.Text = Spokes(cmbrightspokemodelpitch.Text).weight.ToString()
     End Sub
 
 End Class

@@ -8,9 +8,9 @@ Partial Public Class Form1
         If txtleftspokelengthpitch.Text > "0" And txtleftspokeweightpitch2.Text > "0" And txtleftspokepitch.Text > "0" And txtleftfreepitch.Text > "0" Then
             leftkglineardensity = CDbl(txtleftspokeweightpitch2.Text) / CDbl(txtleftspokelengthpitch.Text)
             If chkleftspokethickends.Checked Then
-                txtleftkgpitch.Text = Math.Round(4 * ((CDbl(txtleftspokepitch.Text) / 1.05) ^ 2) * ((CDbl(txtleftfreepitch.Text) / 1000) ^ 2) * CDbl(leftkglineardensity) / 9.80665, 0)
+                txtleftkgpitch.Text = Math.Round(4 * ((CDbl(txtleftspokepitch.Text) / 1.05) ^ 2) * ((CDbl(txtleftfreepitch.Text) / 1000) ^ 2) * leftkglineardensity / 9.80665, 0)
             Else
-                txtleftkgpitch.Text = Math.Round(4 * ((CDbl(txtleftspokepitch.Text) * 1.02) ^ 2) * ((CDbl(txtleftfreepitch.Text) / 1000) ^ 2) * CDbl(leftkglineardensity) / 9.80665, 0)
+                txtleftkgpitch.Text = Math.Round(4 * ((CDbl(txtleftspokepitch.Text) * 1.02) ^ 2) * ((CDbl(txtleftfreepitch.Text) / 1000) ^ 2) * leftkglineardensity / 9.80665, 0)
             End If
         Else
             txtleftkgpitch.Text = 0

@@ -11,7 +11,7 @@ Public Class Form2
 
             ' With the defaults the angle is 2π·3/16 (67.5°), giving about 263.5 minus half the
             ' 2,5 hole, so 262.3 mm.
-            c1 = Math.Sqrt((CDbl(txttk.Text) / 2 * Math.Sin(6.283185307179586 * CDbl(txtlace.Text) / CDbl(txtspokecount.Text))) ^ 2 + (CDbl(txterd.Text) / 2 - CDbl(txttk.Text) / 2 * Math.Cos(6.283185307179586 * CDbl(txtlace.Text) / CDbl(txtspokecount.Text))) ^ 2 + ((CDbl(txtwlwr.Text)) ^ 2)) - (CDbl(txthubhole.Text)) / 2
+            c1 = Math.Sqrt((CDbl(txttk.Text) / 2 * Math.Sin(2 * Math.PI * CDbl(txtlace.Text) / CDbl(txtspokecount.Text))) ^ 2 + (CDbl(txterd.Text) / 2 - CDbl(txttk.Text) / 2 * Math.Cos(2 * Math.PI * CDbl(txtlace.Text) / CDbl(txtspokecount.Text))) ^ 2 + ((CDbl(txtwlwr.Text)) ^ 2)) - (CDbl(txthubhole.Text)) / 2
 
             txtresspokelength.Text = c1
         End If
